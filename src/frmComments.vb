@@ -7,7 +7,7 @@ Public Class frmComments
     Private mdsComments As DataSet
 
     Private Sub frmComments_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Icon = AppResources.frmMainToolbar.Icon
+        Icon = AppResources.MainForm.Icon
 
         FillComments()
 

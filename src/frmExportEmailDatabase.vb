@@ -1,7 +1,7 @@
 Public Class frmExportEmailDatabase
 
     Private Sub frmExportEmailDatabase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
-        Icon = AppResources.frmMain.Icon
+        Icon = AppResources.MainForm.Icon
 
     End Sub
 
@@ -74,7 +74,7 @@ Public Class frmExportEmailDatabase
             ' The writer is closed before the stream so its buffered text reaches the file.
             sw.Close()
             fs.Close()
-            MsgBox(AppConfig.emails.Tables("tMain").Rows.Count & " emails found and exported" & CountFormatter.GetPlurals(AppConfig.emails.Tables("tMain").Rows.Count) & ".", MsgBoxStyle.OkOnly, "Export Email Database")
+            MsgBox(AppConfig.emails.Tables("tMain").Rows.Count & " email" & CountFormatter.GetPlurals(AppConfig.emails.Tables("tMain").Rows.Count) & " found and exported.", MsgBoxStyle.OkOnly, "Export Email Database")
         End If
     End Sub
 

@@ -206,7 +206,7 @@ Partial Public Class frmManualFeedback
 						If Temp > 0 Then
 							' We found a transaction
 							NextTemp = InStr(LookFor, Page, "<td align=", CompareMethod.Binary)
-							Comment = Mid(Page, LookFor + 9, NextTemp - LookFor - 9)
+							Comment = Mid(Page, LookFor + 11, NextTemp - LookFor - 11)
 							Comment = HttpUtility.UrlDecode(Comment)
 
 							LookFor = InStr(NextTemp, Page, "<td>", CompareMethod.Binary)
@@ -737,7 +737,7 @@ Partial Public Class frmManualFeedback
 	End Sub
 
 	Private Sub LstAuctions_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles LstAuctions.ColumnClick
-
+		SortClass.SortBy(e.Column)
 	End Sub
 
 	Private Sub CmdView_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdView.Click

@@ -9,7 +9,7 @@ Partial Public Class frmSettings
     ''' it.
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeControls() Handles MyBase.Load, Me.Closing
+    Private Sub InitializeControls()
         ' Each setter stores a new control instance, and every later line reaches that control
         ' only through its getter. A control's setter call must therefore come before the first
         ' getter call for it, and calling a setter again replaces the control that the later lines

@@ -1,0 +1,10 @@
+Imports System.Text.RegularExpressions
+
+Module ItemNameParser
+    ''' <summary>
+    ''' The e-mail address that the text holds, or String.Empty when it holds none.
+    ''' </summary>
+    Public Function Extract(ByVal text As String) As String
+        Return Regex.Match(text, "[A-Za-z0-9._%+-]+@[A-Za-z0-9.-]+\.[A-Za-z]{2,}").Value
+    End Function
+End Module
