@@ -76,7 +76,7 @@ Partial Class cInputBox
         Me.MinimizeBox = False
         Me.Name = "cInputBox"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
