@@ -25,7 +25,9 @@ Module Ui
             ready.WaitOne()
         End If
         mErrors.Clear()
-        mInvoker.Invoke(action)
+        Dim result As IAsyncResult = mInvoker.BeginInvoke(action)
+        Assert.True(result.AsyncWaitHandle.WaitOne(60000), "The window work did not finish within a minute.")
+        mInvoker.EndInvoke(result)
         Assert.Empty(mErrors)
     End Sub
 
