@@ -30,7 +30,12 @@ Module CountFormatter
     ''' Opens the address with the system's handler.
     ''' </summary>
     Public Sub OpenUrl(ByVal url As String)
-        Process.Start(url)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            ' Mono does not hand an address to the desktop's handler; xdg-open is that handler.
+            Process.Start("xdg-open", """" & url & """")
+        Else
+            Process.Start(url)
+        End If
     End Sub
 
     ''' <summary>
