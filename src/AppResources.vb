@@ -45,7 +45,7 @@ Module AppResources
         ''' <summary>
         ''' Adds the text as a new line; line -1 means at the end.
         ''' </summary>
-        Public Overloads Sub Write(ByVal text As String, ByVal kind As Integer, ByVal line As Integer)
+        Public Sub Write(ByVal text As String, ByVal kind As Integer, ByVal line As Integer)
             SelectionStart = TextLength
             SelectionColor = KindColor(kind)
             AppendText(text & Environment.NewLine)
