@@ -15,7 +15,10 @@ Module AppConfig
     ''' </summary>
     Public gavarTags() As String
 
-    Private Function DataFile(ByVal name As String) As String
+    ''' <summary>
+    ''' A file of the program's data, in the program folder.
+    ''' </summary>
+    Friend Function DataFile(ByVal name As String) As String
         Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name)
     End Function
 

@@ -22,7 +22,7 @@ Module FeedbackRecorder
     End Sub
 
     Private Sub AppendRecord(ByVal account As String, ByVal ParamArray values() As Object)
-        File.AppendAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, account & ".log"), String.Join(vbTab, values) & Environment.NewLine)
+        File.AppendAllText(AppConfig.DataFile(account & ".log"), String.Join(vbTab, values) & Environment.NewLine)
     End Sub
 
     ''' <summary>

@@ -5,7 +5,7 @@ Public Class CommentsTests
     ''' </summary>
     Private Function OpenComments(ByVal tags() As String, ParamArray comments()() As Object) As frmComments
         Dim ds As New DataSet
-        ds.ReadXml(Ui.DataFile("Comments.xml"))
+        ds.ReadXml(AppConfig.DataFile("Comments.xml"))
         ds.Tables("Comments").Clear()
         ds.Tables("Tags").Clear()
         For Each row In comments
@@ -14,7 +14,7 @@ Public Class CommentsTests
         For Each tag In tags
             ds.Tables("Tags").Rows.Add(tag)
         Next
-        ds.WriteXml(Ui.DataFile("Comments.xml"), XmlWriteMode.WriteSchema)
+        ds.WriteXml(AppConfig.DataFile("Comments.xml"), XmlWriteMode.WriteSchema)
         Ui.StartProgram()
         AppResources.MainForm.tsbComments.PerformClick()
         Return Ui.OpenForm(Of frmComments)()
@@ -22,7 +22,7 @@ Public Class CommentsTests
 
     Private Function ReadBack() As DataTable
         Dim ds As New DataSet
-        ds.ReadXml(Ui.DataFile("Comments.xml"))
+        ds.ReadXml(AppConfig.DataFile("Comments.xml"))
         Return ds.Tables("Comments")
     End Function
 
@@ -71,14 +71,14 @@ Public Class CommentsTests
     Public Sub CancelWritesBackTheCommentsAsOpened()
         Ui.Run(Sub()
                    Dim f = OpenComments({"Top"}, New Object() {"Great buyer", True, False, "Top"}, New Object() {"Fast", False, True, "(Preserve)"})
-                   Dim atOpen = File.ReadAllText(Ui.DataFile("Comments.xml"))
+                   Dim atOpen = File.ReadAllText(AppConfig.DataFile("Comments.xml"))
                    Ui.WhenInput("Slow")
                    f.cmdCommentAdd.PerformClick()
                    f.chkSelling.Checked = False
                    f.lstComments.SelectedItem = "Fast"
                    f.cmdCommentRemove.PerformClick()
                    f.cmdCancel.PerformClick()
-                   Assert.Equal(atOpen, File.ReadAllText(Ui.DataFile("Comments.xml")))
+                   Assert.Equal(atOpen, File.ReadAllText(AppConfig.DataFile("Comments.xml")))
                End Sub)
     End Sub
 

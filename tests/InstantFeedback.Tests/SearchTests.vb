@@ -18,7 +18,7 @@ Public Class SearchTests
 
     Public Sub New()
         FeedbackSite.Reset()
-        For Each name In {TagLog, Opened, Ui.DataFile("alice.log"), Ui.DataFile("bob.log")}
+        For Each name In {TagLog, Opened, AppConfig.DataFile("alice.log"), AppConfig.DataFile("bob.log")}
             File.Delete(name)
         Next
     End Sub
@@ -138,8 +138,8 @@ Public Class SearchTests
                    Assert.Equal(3, f.LstAuctions.Items.Count)
                    Assert.True(f.CmdPostComments.Enabled)
                End Sub)
-        Assert.False(File.Exists(Ui.DataFile("alice.log")))
-        Assert.False(File.Exists(Ui.DataFile("bob.log")))
+        Assert.False(File.Exists(AppConfig.DataFile("alice.log")))
+        Assert.False(File.Exists(AppConfig.DataFile("bob.log")))
     End Sub
 
     <Fact>
@@ -154,8 +154,8 @@ Public Class SearchTests
                    Assert.DoesNotContain("No address here", AppResources.ChatLog.Text)
                End Sub)
         Assert.Equal({"carl" & Tag & "Thanks carl@example.com", "erin" & Tag & "Write to erin@example.org"}, File.ReadAllLines(TagLog))
-        Assert.Equal({"Please leave feedback" & vbTab & "alice" & vbTab & "Thanks carl@example.com" & vbTab & "carl" & vbTab & "98908501" & vbTab & "carl@example.com" & vbTab & "False"}, File.ReadAllLines(Ui.DataFile("alice.log")))
-        Assert.Single(File.ReadAllLines(Ui.DataFile("bob.log")))
+        Assert.Equal({"Please leave feedback" & vbTab & "alice" & vbTab & "Thanks carl@example.com" & vbTab & "carl" & vbTab & "98908501" & vbTab & "carl@example.com" & vbTab & "False"}, File.ReadAllLines(AppConfig.DataFile("alice.log")))
+        Assert.Single(File.ReadAllLines(AppConfig.DataFile("bob.log")))
     End Sub
 
     <Fact>

@@ -42,10 +42,6 @@ Module Ui
         AppResources.MainForm.Show()
     End Sub
 
-    Public Function DataFile(ByVal name As String) As String
-        Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name)
-    End Function
-
     ''' <summary>
     ''' Runs answer on the first shown window that fits, a modal one included.
     ''' </summary>
