@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Net
+Imports System.Web
 
 Module WebFeedbackClient
     ''' <summary>
@@ -12,7 +13,7 @@ Module WebFeedbackClient
     ''' </summary>
     Public Sub GetAPICommentStatus(ByVal account As String)
         mCookies(account) = New CookieContainer
-        GetPage("https://offer.ebayadvertising.com/ads4/reportstatus.php?uid=" & account, account)
+        GetPage("https://offer.ebayadvertising.com/ads4/reportstatus.php?uid=" & HttpUtility.UrlEncode(account), account)
     End Sub
 
     ''' <summary>

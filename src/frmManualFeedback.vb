@@ -160,10 +160,9 @@ Partial Public Class frmManualFeedback
 			WebFeedbackClient.GetAPICommentStatus(AccountName)
 
 			Do
-				AccountName = HttpUtility.UrlEncode(AccountName)
 				LblSearch.Text = "Searching Page " & CommentID.ToString
 
-				Page = WebFeedbackClient.GetPage("https://offer.ebayadvertising.com/ads4/reportstatus.php?uid=" & AccountName & "&price=30&size=" & CommentID.ToString & "&order=0&nid=9&uv=a", AccountName)
+				Page = WebFeedbackClient.GetPage("https://offer.ebayadvertising.com/ads4/reportstatus.php?uid=" & HttpUtility.UrlEncode(AccountName) & "&price=30&size=" & CommentID.ToString & "&order=0&nid=9&uv=a", AccountName)
 
 				' Determine where the good stuff starts
 				Temp = InStr(1, Page, "<", CompareMethod.Binary)

@@ -69,20 +69,20 @@ Public Class SearchTests
 
     <Fact>
     Public Sub ListsEachAccountsEntriesPageAfterPage()
-        FeedbackSite.Pages(FeedbackSite.PageAddress("alice", 1)) = FeedbackSite.Page(True, FeedbackSite.Row("carl", "501", "Great buyer", "positive"))
-        FeedbackSite.Pages(FeedbackSite.PageAddress("alice", 2)) = FeedbackSite.Page(False,
+        FeedbackSite.Pages(FeedbackSite.PageAddress("al+ice", 1)) = FeedbackSite.Page(True, FeedbackSite.Row("carl", "501", "Great buyer", "positive"))
+        FeedbackSite.Pages(FeedbackSite.PageAddress("al+ice", 2)) = FeedbackSite.Page(False,
             FeedbackSite.Row("carl", "501", "Great buyer", "positive"), FeedbackSite.Row("dana", "502", "Slow payment", "neutral"))
         FeedbackSite.Pages(FeedbackSite.PageAddress("bob", 1)) = FeedbackSite.Page(False, FeedbackSite.Row("erin", "503", "Never paid", "negative"))
         Ui.Run(Sub()
-                   Dim f = Search("alice", "bob")
-                   Assert.Equal({"carl|98908501|Great buyer|98908Dec-15-26|alice",
-                                 "dana|98908502|Slow payment|98908Dec-15-26|alice",
+                   Dim f = Search("al ice", "bob")
+                   Assert.Equal({"carl|98908501|Great buyer|98908Dec-15-26|al ice",
+                                 "dana|98908502|Slow payment|98908Dec-15-26|al ice",
                                  "erin|98908503|Never paid|98908Dec-15-26|bob"}, Rows(f))
                    Assert.Equal({2, 1, 0}, f.LstAuctions.Items.Cast(Of ListViewItem).Select(Function(i) i.ImageIndex))
                    Assert.Contains("Retrieving Comments For User bob (Page 1)", AppResources.ChatLog.Text)
                    Assert.True(f.LstAuctions.Visible)
                End Sub)
-        Assert.Equal({FeedbackSite.Address & "alice", FeedbackSite.PageAddress("alice", 1), FeedbackSite.PageAddress("alice", 2),
+        Assert.Equal({FeedbackSite.Address & "al+ice", FeedbackSite.PageAddress("al+ice", 1), FeedbackSite.PageAddress("al+ice", 2),
                       FeedbackSite.Address & "bob", FeedbackSite.PageAddress("bob", 1)}, FeedbackSite.Requested)
     End Sub
 
