@@ -150,7 +150,10 @@ Public Class frmComments
                 strInput = frmInput.Results
 
                 If strInput <> String.Empty Then
-                    If strInput <> strComment Then
+                    ' Texts are the lookup key, so another comment's text is refused, as in Add.
+                    If strInput <> strComment And GetCommentRowIndex("Comments", "Text", strInput) > -1 Then
+                        Beep()
+                    ElseIf strInput <> strComment Then
                         lngRow = GetCommentRowIndex("Comments", "Text", strComment)
                         If lngRow > -1 Then
                             gdsComments.Tables("Comments").Rows(lngRow).Delete()

@@ -55,15 +55,18 @@ Public Class CommentsTests
     End Sub
 
     <Fact>
-    Public Sub DuplicateOrEmptyTextAddsNothing()
+    Public Sub DuplicateOrEmptyTextAddsOrRenamesNothing()
         Ui.Run(Sub()
-                   Dim f = OpenComments({}, New Object() {"Great buyer", True, True, "(Preserve)"})
+                   Dim f = OpenComments({}, New Object() {"Great buyer", True, True, "(Preserve)"}, New Object() {"Fast", False, True, "(Preserve)"})
                    Ui.WhenInput("Great buyer")
                    f.cmdCommentAdd.PerformClick()
                    Ui.WhenInput(String.Empty)
                    f.cmdCommentAdd.PerformClick()
-                   Assert.Equal(1, f.lstComments.Items.Count)
-                   Assert.Equal(1, AppConfig.gdsComments.Tables("Comments").Rows.Count)
+                   f.lstComments.SelectedItem = "Fast"
+                   Ui.WhenInput("Great buyer")
+                   f.cmdCommentModify.PerformClick()
+                   Assert.Equal({"Fast", "Great buyer"}, f.lstComments.Items.Cast(Of String))
+                   Assert.Equal(2, AppConfig.gdsComments.Tables("Comments").Rows.Count)
                End Sub)
     End Sub
 
