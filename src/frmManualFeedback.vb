@@ -424,17 +424,19 @@ Partial Public Class frmManualFeedback
 							If Temp > 0 Then
 								LookFor = InStr(Temp, LowerHTML, "<`<")
 
-								Page = Mid(HTML, Temp + 21, LookFor - Temp - 21)
+								If LookFor > 0 Then
+									Page = Mid(HTML, Temp + 21, LookFor - Temp - 21)
 
-								Page = HttpUtility.HtmlDecode(Page)
-								Page = HttpUtility.UrlDecode(Page)
-								Page = Page.Replace("<br/>", String.Empty)
-								Page = Page.Replace(Chr(160), String.Empty) ' get rid of non-breaking space
+									Page = HttpUtility.HtmlDecode(Page)
+									Page = HttpUtility.UrlDecode(Page)
+									Page = Page.Replace("<br/>", String.Empty)
+									Page = Page.Replace(Chr(160), String.Empty) ' get rid of non-breaking space
 
-								' A reply counts only when the text equals the row's account
-								' name, ignoring case and surrounding spaces.
-								If AccountName.ToLower.Trim = Page.ToLower.Trim Then
-									Replied = True
+									' A reply counts only when the text equals the row's account
+									' name, ignoring case and surrounding spaces.
+									If AccountName.ToLower.Trim = Page.ToLower.Trim Then
+										Replied = True
+									End If
 								End If
 							End If
 						Else
@@ -444,7 +446,7 @@ Partial Public Class frmManualFeedback
 								LookFor = InStr(Temp, HTML, "<td align=")
 
 								If LookFor > 0 Then
-									Page = Mid(HTML, Temp + 7, LookFor - Temp - 7).ToLower.Trim
+									Page = Mid(HTML, Temp + 9, LookFor - Temp - 9).ToLower.Trim
 									Page = HttpUtility.UrlDecode(Page)
 
 									If AccountName.ToLower.Trim = Page.ToLower.Trim Then
