@@ -4,39 +4,41 @@ Imports System.Web
 Module MailSender
     Public Function SendMail(ByVal recipient As String, ByVal subject As String, ByVal content As String) As String
         Try
-            Dim message As New MailMessage()
+            Using message As New MailMessage()
 
-            Dim fromEmail As String
+                Dim fromEmail As String
 
-            If Not (AppConfig.cms.Tables("tblSmtpServer").Rows(0)("FullName") = String.Empty) Then
-                fromEmail = AppConfig.cms.Tables("tblSmtpServer").Rows(0)("FullName") & "<" & AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Username") & ">"
-            Else
-                fromEmail = AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Username")
-            End If
+                If Not (AppConfig.cms.Tables("tblSmtpServer").Rows(0)("FullName") = String.Empty) Then
+                    fromEmail = AppConfig.cms.Tables("tblSmtpServer").Rows(0)("FullName") & "<" & AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Username") & ">"
+                Else
+                    fromEmail = AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Username")
+                End If
 
-            message.From = New MailAddress(fromEmail)
-            message.To.Add(New MailAddress(recipient))
+                message.From = New MailAddress(fromEmail)
+                message.To.Add(New MailAddress(recipient))
 
-            message.Subject = subject
-            message.Body = content
-            message.IsBodyHtml = True
+                message.Subject = subject
+                message.Body = content
+                message.IsBodyHtml = True
 
-            Dim smtp As New SmtpClient()
+                Using smtp As New SmtpClient()
 
-            smtp.Host = AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Host")
-            smtp.Port = AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Port")
+                    smtp.Host = AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Host")
+                    smtp.Port = AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Port")
 
-            If Not (AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Username") = String.Empty) Then
-                Dim cred As New Net.NetworkCredential(AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Username"), AppResources.gg.DecryptString(AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Password")))
-                smtp.UseDefaultCredentials = False
-                smtp.Credentials = cred
-            End If
+                    If Not (AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Username") = String.Empty) Then
+                        Dim cred As New Net.NetworkCredential(AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Username"), AppResources.gg.DecryptString(AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Password")))
+                        smtp.UseDefaultCredentials = False
+                        smtp.Credentials = cred
+                    End If
 
-            If AppConfig.cms.Tables("tblSmtpServer").Rows(0)("SSL") = True Then
-                smtp.EnableSsl = True
-            End If
+                    If AppConfig.cms.Tables("tblSmtpServer").Rows(0)("SSL") = True Then
+                        smtp.EnableSsl = True
+                    End If
 
-            smtp.Send(message)
+                    smtp.Send(message)
+                End Using
+            End Using
 
             Return String.Empty
         Catch ex As Exception

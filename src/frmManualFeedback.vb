@@ -231,8 +231,9 @@ Partial Public Class frmManualFeedback
 
 							LookFor = InStr(CellEnd, Page, "<td><img src=", CompareMethod.Binary)
 
-							' When no image cell follows, DateString keeps whatever value the
-							' previous row set.
+							' When no image cell follows, the row has no date.
+							DateString = String.Empty
+
 							If LookFor > 0 Then
 								NextTemp = InStr(LookFor, Page, ResourceLoader.ResolveString(1243298908), CompareMethod.Binary)
 								CellStart = InStr(NextTemp, Page, "</a>", CompareMethod.Binary)
@@ -526,38 +527,40 @@ Partial Public Class frmManualFeedback
 		Dim objStreamWriter As StreamWriter
 
 		' AppendText creates the log if it is missing. Each request adds one line, and the
-		' file is closed after the loop.
+		' file is closed after the loop, also when a row fails.
 		objStreamWriter = File.AppendText(AppDomain.CurrentDomain.BaseDirectory & "\AutomationRemoval.log")
 
-		For i = 0 To LstAuctions.Items.Count - 1
-			If LstAuctions.Items(i).Checked = True Then
+		Try
+			For i = 0 To LstAuctions.Items.Count - 1
+				If LstAuctions.Items(i).Checked = True Then
 
-				Username = LstAuctions.Items(i).SubItems(3).Text
-				Item = LstAuctions.Items(i).SubItems(1).Text
-				ID = LstAuctions.Items(i).SubItems(2).Text
-				strFile = LstAuctions.Items(i).SubItems(5).Text
+					Username = LstAuctions.Items(i).SubItems(3).Text
+					Item = LstAuctions.Items(i).SubItems(1).Text
+					ID = LstAuctions.Items(i).SubItems(2).Text
+					strFile = LstAuctions.Items(i).SubItems(5).Text
 
-				strResponse = ItemNameParser.Extract(Username)
+					strResponse = ItemNameParser.Extract(Username)
 
-				' An empty result skips the row, so nothing is logged, greyed or recorded.
-				If strResponse <> String.Empty Then
-					AppResources.ChatLog.Write("Sent <b>" & Username & "</b> " & strResponse & ">", 1, -1)
+					' An empty result skips the row, so nothing is logged, greyed or recorded.
+					If strResponse <> String.Empty Then
+						AppResources.ChatLog.Write("Sent <b>" & Username & "</b> " & strResponse & ">", 1, -1)
 
-					' This exact line format is what FeebackTagExists searches for on the next
-					' load. Keep both in step.
-					objStreamWriter.WriteLine(Item & ": http://www.ebay.com/fb/FeedBack.asp?User=" & Username)
+						' This exact line format is what FeebackTagExists searches for on the next
+						' load. Keep both in step.
+						objStreamWriter.WriteLine(Item & ": http://www.ebay.com/fb/FeedBack.asp?User=" & Username)
 
-					' Mark this as done
-					LstAuctions.Items(i).ForeColor = Color.Silver
+						' Mark this as done
+						LstAuctions.Items(i).ForeColor = Color.Silver
 
-					' This needs at least one row in the Requests table.
-					FeedbackRecorder.WriteReply(CStr(AppConfig.Data.Tables("Requests").Rows(0)("Subject")), strFile, Username, Item, ID, strResponse, False)
+						' This needs at least one row in the Requests table.
+						FeedbackRecorder.WriteReply(CStr(AppConfig.Data.Tables("Requests").Rows(0)("Subject")), strFile, Username, Item, ID, strResponse, False)
 
+					End If
 				End If
-			End If
-		Next
-
-		objStreamWriter.Close()
+			Next
+		Finally
+			objStreamWriter.Close()
+		End Try
 
 		Cursor = Cursors.Arrow
 
