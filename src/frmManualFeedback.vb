@@ -134,9 +134,9 @@ Partial Public Class frmManualFeedback
 				AppResources.SettingsOpen = True
 				objSettings.Show()
 
-				For x = 0 To objSettings.GetSettingsTabs.TabPages.Count - 1
-					If objSettings.GetSettingsTabs.TabPages(x).Text = "eBay" Then
-						objSettings.GetSettingsTabs.SelectedTab = objSettings.GetSettingsTabs.TabPages(x)
+				For x = 0 To objSettings.Pane.TabPages.Count - 1
+					If objSettings.Pane.TabPages(x).Text = "eBay" Then
+						objSettings.Pane.SelectedTab = objSettings.Pane.TabPages(x)
 					End If
 				Next
 			End If

@@ -10,1515 +10,1513 @@ Partial Public Class frmSettings
     ''' </summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeControls()
-        ' Each setter stores a new control instance, and every later line reaches that control
-        ' only through its getter. A control's setter call must therefore come before the first
-        ' getter call for it, and calling a setter again replaces the control that the later lines
-        ' configure.
-        SetTreeOptions(New System.Windows.Forms.TreeView)
-        SetOkButton(New System.Windows.Forms.Button)
-        SetCancelButton(New System.Windows.Forms.Button)
-        SetHideLabel(New System.Windows.Forms.Label)
-        SetFileDialog(New System.Windows.Forms.OpenFileDialog)
-        SetCmdApply(New System.Windows.Forms.Button)
-        SetTabPage9(New System.Windows.Forms.TabPage)
-        SetGroupBox18(New System.Windows.Forms.GroupBox)
-        SetLblDescriptionLog(New System.Windows.Forms.Label)
-        SetGroupBox19(New System.Windows.Forms.GroupBox)
-        SetTxtLogLines(New System.Windows.Forms.TextBox)
-        SetLabel19(New System.Windows.Forms.Label)
-        SetTabPage3(New System.Windows.Forms.TabPage)
-        SetGroupBox5(New System.Windows.Forms.GroupBox)
-        SetLblDescriptionIntervals(New System.Windows.Forms.Label)
-        SetGroupBox6(New System.Windows.Forms.GroupBox)
-        SetCboIntervals(New System.Windows.Forms.ComboBox)
-        SetLabel3(New System.Windows.Forms.Label)
-        SetTabPage11(New System.Windows.Forms.TabPage)
-        SetGroupBox22(New System.Windows.Forms.GroupBox)
-        SetLblDescriptionSystemTray(New System.Windows.Forms.Label)
-        SetGroupBox23(New System.Windows.Forms.GroupBox)
-        SetCboSystemTrayDoubleClick(New System.Windows.Forms.ComboBox)
-        SetLabel6(New System.Windows.Forms.Label)
-        SetTabPage13(New System.Windows.Forms.TabPage)
-        SetGroupBox27(New System.Windows.Forms.GroupBox)
-        SetLblDescriptionBlacklist(New System.Windows.Forms.Label)
-        SetGroupBox28(New System.Windows.Forms.GroupBox)
-        SetLstBlacklist(New System.Windows.Forms.ListView)
-        SetCmdBlacklistAdd(New System.Windows.Forms.Button)
-        SetCmdBlacklistRemove(New System.Windows.Forms.Button)
-        SetCmdBlacklistModify(New System.Windows.Forms.Button)
-        SetTemplatesPage(New System.Windows.Forms.TabPage)
-        SetGroupBox14(New System.Windows.Forms.GroupBox)
-        SetLblDescriptionTemplates(New System.Windows.Forms.Label)
-        SetGroupBox15(New System.Windows.Forms.GroupBox)
-        SetHintCheckBox1(New System.Windows.Forms.CheckBox)
-        SetActionButton1(New System.Windows.Forms.Button)
-        SetActionButton2(New System.Windows.Forms.Button)
-        SetActionButton3(New System.Windows.Forms.Button)
-        SetCaptionLabel1(New System.Windows.Forms.Label)
-        SetInputTextBox1(New System.Windows.Forms.TextBox)
-        SetSettingsPage1(New System.Windows.Forms.TabPage)
-        SetOptionsGroup18(New System.Windows.Forms.GroupBox)
-        SetCaptionLabel16(New System.Windows.Forms.Label)
-        SetOptionsGroup19(New System.Windows.Forms.GroupBox)
-        SetEmailOption(New System.Windows.Forms.CheckBox)
-        SetLabel10(New System.Windows.Forms.Label)
-        SetEmailServerPort(New System.Windows.Forms.TextBox)
-        SetTestMailServer(New System.Windows.Forms.Button)
-        SetLabel30(New System.Windows.Forms.Label)
-        SetLabel31(New System.Windows.Forms.Label)
-        SetLabel32(New System.Windows.Forms.Label)
-        SetEmailServer(New System.Windows.Forms.TextBox)
-        SetEmailPassword(New System.Windows.Forms.TextBox)
-        SetEmailUsername(New System.Windows.Forms.TextBox)
-        SetLabel28(New System.Windows.Forms.Label)
-        SetEmailAddress(New System.Windows.Forms.TextBox)
-        SetLabel29(New System.Windows.Forms.Label)
-        SetEmailName(New System.Windows.Forms.TextBox)
-        SetSettingsPage2(New System.Windows.Forms.TabPage)
-        SetOptionsGroup1(New System.Windows.Forms.GroupBox)
-        SetCaptionLabel2(New System.Windows.Forms.Label)
-        SetOptionsGroup2(New System.Windows.Forms.GroupBox)
-        SetItemsList1(New System.Windows.Forms.CheckedListBox)
-        SetSettingsPage3(New System.Windows.Forms.TabPage)
-        SetOptionsGroup3(New System.Windows.Forms.GroupBox)
-        SetCaptionLabel3(New System.Windows.Forms.Label)
-        SetOptionsGroup4(New System.Windows.Forms.GroupBox)
-        SetCaptionLabel4(New System.Windows.Forms.Label)
-        SetToggleCheckBox1(New System.Windows.Forms.CheckBox)
-        SetInputTextBox2(New System.Windows.Forms.TextBox)
-        SetInputTextBox3(New System.Windows.Forms.TextBox)
-        SetCaptionLabel5(New System.Windows.Forms.Label)
-        SetSettingsPage4(New System.Windows.Forms.TabPage)
-        SetOptionsGroup5(New System.Windows.Forms.GroupBox)
-        SetCaptionLabel6(New System.Windows.Forms.Label)
-        SetOptionsGroup6(New System.Windows.Forms.GroupBox)
-        SetItemsList2(New System.Windows.Forms.CheckedListBox)
-        SetSettingsPage5(New System.Windows.Forms.TabPage)
-        SetOptionsGroup7(New System.Windows.Forms.GroupBox)
-        SetCaptionLabel7(New System.Windows.Forms.Label)
-        SetOptionsGroup8(New System.Windows.Forms.GroupBox)
-        SetActionButton4(New System.Windows.Forms.Button)
-        SetActionButton5(New System.Windows.Forms.Button)
-        SetActionButton6(New System.Windows.Forms.Button)
-        SetCaptionLabel8(New System.Windows.Forms.Label)
-        SetInputTextBox4(New System.Windows.Forms.TextBox)
-        SetSettingsPage6(New System.Windows.Forms.TabPage)
-        SetPostTitleAsComment(New System.Windows.Forms.CheckBox)
-        SetOptionsGroup9(New System.Windows.Forms.GroupBox)
-        SetLabel4(New System.Windows.Forms.Label)
-        SetLabel1(New System.Windows.Forms.Label)
-        SetDefaultBuyingComment(New System.Windows.Forms.ComboBox)
-        SetRandomFeedback(New System.Windows.Forms.CheckBox)
-        SetSelectionBox1(New System.Windows.Forms.ComboBox)
-        SetOptionsGroup10(New System.Windows.Forms.GroupBox)
-        SetCaptionLabel9(New System.Windows.Forms.Label)
-        SetOptionsGroup11(New System.Windows.Forms.GroupBox)
-        SetTestAccount(New System.Windows.Forms.Button)
-        SetToggleCheckBox2(New System.Windows.Forms.CheckBox)
-        SetActionButton7(New System.Windows.Forms.Button)
-        SetActionButton8(New System.Windows.Forms.Button)
-        SetActionButton9(New System.Windows.Forms.Button)
-        SetItemsList3(New System.Windows.Forms.ListBox)
-        SetSettingsPage7(New System.Windows.Forms.TabPage)
-        SetOptionsGroup12(New System.Windows.Forms.GroupBox)
-        SetCaptionLabel10(New System.Windows.Forms.Label)
-        SetOptionsGroup13(New System.Windows.Forms.GroupBox)
-        SetFollowupIncludeTitle(New System.Windows.Forms.CheckBox)
-        SetCaptionLabel11(New System.Windows.Forms.Label)
-        SetInputTextBox5(New System.Windows.Forms.TextBox)
-        SetSettingsPage8(New System.Windows.Forms.TabPage)
-        SetOptionsGroup14(New System.Windows.Forms.GroupBox)
-        SetCaptionLabel12(New System.Windows.Forms.Label)
-        SetOptionsGroup15(New System.Windows.Forms.GroupBox)
-        SetToggleCheckBox3(New System.Windows.Forms.CheckBox)
-        SetCaptionLabel13(New System.Windows.Forms.Label)
-        SetInputTextBox6(New System.Windows.Forms.TextBox)
-        SetSettingsPage9(New System.Windows.Forms.TabPage)
-        SetOptionsGroup16(New System.Windows.Forms.GroupBox)
-        SetCaptionLabel14(New System.Windows.Forms.Label)
-        SetActionButton10(New System.Windows.Forms.Button)
-        SetOptionsGroup17(New System.Windows.Forms.GroupBox)
-        SetCaptionLabel15(New System.Windows.Forms.Label)
-        SetSettingsTabs(New System.Windows.Forms.TabControl)
-        SetTabPage5(New System.Windows.Forms.TabPage)
-        SetGroupBox10(New System.Windows.Forms.GroupBox)
-        SetLabel5(New System.Windows.Forms.Label)
-        SetRegionName(New System.Windows.Forms.ComboBox)
-        SetRegionalDescriptionGroup(New System.Windows.Forms.GroupBox)
-        SetDescriptionRegional(New System.Windows.Forms.Label)
+        ' Each field gets its new control here, before the first line that configures it.
+        ' Assigning a field again would replace the control that the later lines configure.
+        Me.treeOptions = New System.Windows.Forms.TreeView
+        Me.cmdOK = New System.Windows.Forms.Button
+        Me.cmdCancel = New System.Windows.Forms.Button
+        Me.lblHide = New System.Windows.Forms.Label
+        Me.FileDialog = New System.Windows.Forms.OpenFileDialog
+        Me.cmdApply = New System.Windows.Forms.Button
+        Me.TabPage9 = New System.Windows.Forms.TabPage
+        Me.GroupBox18 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptionLog = New System.Windows.Forms.Label
+        Me.GroupBox19 = New System.Windows.Forms.GroupBox
+        Me.txtLogLines = New System.Windows.Forms.TextBox
+        Me.Label19 = New System.Windows.Forms.Label
+        Me.TabPage3 = New System.Windows.Forms.TabPage
+        Me.GroupBox5 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptionIntervals = New System.Windows.Forms.Label
+        Me.GroupBox6 = New System.Windows.Forms.GroupBox
+        Me.cboIntervals = New System.Windows.Forms.ComboBox
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.TabPage11 = New System.Windows.Forms.TabPage
+        Me.GroupBox22 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptionSystemTray = New System.Windows.Forms.Label
+        Me.GroupBox23 = New System.Windows.Forms.GroupBox
+        Me.cboSystemTrayDoubleClick = New System.Windows.Forms.ComboBox
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.TabPage13 = New System.Windows.Forms.TabPage
+        Me.GroupBox27 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptionBlacklist = New System.Windows.Forms.Label
+        Me.GroupBox28 = New System.Windows.Forms.GroupBox
+        Me.lstBlacklist = New System.Windows.Forms.ListView
+        Me.cmdBlacklistAdd = New System.Windows.Forms.Button
+        Me.cmdBlacklistRemove = New System.Windows.Forms.Button
+        Me.cmdBlacklistModify = New System.Windows.Forms.Button
+        Me.TabPage7 = New System.Windows.Forms.TabPage
+        Me.GroupBox14 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptionTemplates = New System.Windows.Forms.Label
+        Me.GroupBox15 = New System.Windows.Forms.GroupBox
+        Me.chkUseTemplate = New System.Windows.Forms.CheckBox
+        Me.cmdTestTemplate = New System.Windows.Forms.Button
+        Me.cmdBrowseTemplate = New System.Windows.Forms.Button
+        Me.cmdEditTemplate = New System.Windows.Forms.Button
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.txtTemplateFilename = New System.Windows.Forms.TextBox
+        Me.TabPage8 = New System.Windows.Forms.TabPage
+        Me.GroupBox36 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptionEmail = New System.Windows.Forms.Label
+        Me.GroupBox34 = New System.Windows.Forms.GroupBox
+        Me.chkMailEnableSSL = New System.Windows.Forms.CheckBox
+        Me.Label10 = New System.Windows.Forms.Label
+        Me.txtEmailServerPort = New System.Windows.Forms.TextBox
+        Me.cmdTestMailServer = New System.Windows.Forms.Button
+        Me.Label30 = New System.Windows.Forms.Label
+        Me.Label31 = New System.Windows.Forms.Label
+        Me.Label32 = New System.Windows.Forms.Label
+        Me.txtEmailServer = New System.Windows.Forms.TextBox
+        Me.txtEmailPassword = New System.Windows.Forms.TextBox
+        Me.txtEmailUsername = New System.Windows.Forms.TextBox
+        Me.Label28 = New System.Windows.Forms.Label
+        Me.txtEmailAddress = New System.Windows.Forms.TextBox
+        Me.Label29 = New System.Windows.Forms.Label
+        Me.txtEmailName = New System.Windows.Forms.TextBox
+        Me.TabPage2 = New System.Windows.Forms.TabPage
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptionNotifications = New System.Windows.Forms.Label
+        Me.GroupBox4 = New System.Windows.Forms.GroupBox
+        Me.lstNotifications = New System.Windows.Forms.CheckedListBox
+        Me.TabPage10 = New System.Windows.Forms.TabPage
+        Me.GroupBox20 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptionProxy = New System.Windows.Forms.Label
+        Me.GroupBox21 = New System.Windows.Forms.GroupBox
+        Me.lblProxyPort = New System.Windows.Forms.Label
+        Me.chkUseProxy = New System.Windows.Forms.CheckBox
+        Me.txtProxyPort = New System.Windows.Forms.TextBox
+        Me.txtProxyAddress = New System.Windows.Forms.TextBox
+        Me.lblProxyAddress = New System.Windows.Forms.Label
+        Me.TabPage1 = New System.Windows.Forms.TabPage
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptionGeneral = New System.Windows.Forms.Label
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.lstGeneral = New System.Windows.Forms.CheckedListBox
+        Me.TabPage12 = New System.Windows.Forms.TabPage
+        Me.GroupBox24 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptionRequesting = New System.Windows.Forms.Label
+        Me.GroupBox25 = New System.Windows.Forms.GroupBox
+        Me.cmdTestTemplateRequesting = New System.Windows.Forms.Button
+        Me.cmdBrowseTemplateRequesting = New System.Windows.Forms.Button
+        Me.cmdEditTemplateRequesting = New System.Windows.Forms.Button
+        Me.Label9 = New System.Windows.Forms.Label
+        Me.txtTemplateFilenameRequesting = New System.Windows.Forms.TextBox
+        Me.TabPage4 = New System.Windows.Forms.TabPage
+        Me.chkPostTitleAsComment = New System.Windows.Forms.CheckBox
+        Me.GroupBox9 = New System.Windows.Forms.GroupBox
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.cboDefaultBuyingComment = New System.Windows.Forms.ComboBox
+        Me.chkRandomFeedback = New System.Windows.Forms.CheckBox
+        Me.cboDefaultSellingComment = New System.Windows.Forms.ComboBox
+        Me.GroupBox7 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptioneBayAccounts = New System.Windows.Forms.Label
+        Me.GroupBox8 = New System.Windows.Forms.GroupBox
+        Me.cmdTestAccount = New System.Windows.Forms.Button
+        Me.chkAdultLogin = New System.Windows.Forms.CheckBox
+        Me.cmdAccountAdd = New System.Windows.Forms.Button
+        Me.cmdAccountRemove = New System.Windows.Forms.Button
+        Me.cmdAccountModify = New System.Windows.Forms.Button
+        Me.lsteBayAccounts = New System.Windows.Forms.ListBox
+        Me.TabPage14 = New System.Windows.Forms.TabPage
+        Me.GroupBox29 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptionReplies = New System.Windows.Forms.Label
+        Me.GroupBox26 = New System.Windows.Forms.GroupBox
+        Me.chkFollowupIncludeTitle = New System.Windows.Forms.CheckBox
+        Me.Label15 = New System.Windows.Forms.Label
+        Me.txtFollowupPrefix = New System.Windows.Forms.TextBox
+        Me.TabPage15 = New System.Windows.Forms.TabPage
+        Me.GroupBox31 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptionWithdrawals = New System.Windows.Forms.Label
+        Me.GroupBox30 = New System.Windows.Forms.GroupBox
+        Me.chkAutoMutualWithdrawal = New System.Windows.Forms.CheckBox
+        Me.Label18 = New System.Windows.Forms.Label
+        Me.txtAutoMutualWithdrawalMessage = New System.Windows.Forms.TextBox
+        Me.TabPage16 = New System.Windows.Forms.TabPage
+        Me.GroupBox32 = New System.Windows.Forms.GroupBox
+        Me.Label21 = New System.Windows.Forms.Label
+        Me.cmdConnected = New System.Windows.Forms.Button
+        Me.GroupBox33 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptionInternet = New System.Windows.Forms.Label
+        Me.Pane = New System.Windows.Forms.TabControl
+        Me.TabPage5 = New System.Windows.Forms.TabPage
+        Me.GroupBox10 = New System.Windows.Forms.GroupBox
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.cboRegionName = New System.Windows.Forms.ComboBox
+        Me.GroupBox11 = New System.Windows.Forms.GroupBox
+        Me.lblDescriptionRegional = New System.Windows.Forms.Label
         ' Layout is suspended on every container before children are added and bounds are set, so
         ' each one lays out once at the Resume calls instead of after every property change. Every
         ' SuspendLayout here needs its ResumeLayout below, because a container left suspended
         ' stops arranging its children.
-        GetTabPage9().SuspendLayout()
-        GetGroupBox18().SuspendLayout()
-        GetGroupBox19().SuspendLayout()
-        GetTabPage3().SuspendLayout()
-        GetGroupBox5().SuspendLayout()
-        GetGroupBox6().SuspendLayout()
-        GetTabPage11().SuspendLayout()
-        GetGroupBox22().SuspendLayout()
-        GetGroupBox23().SuspendLayout()
-        GetTabPage13().SuspendLayout()
-        GetGroupBox27().SuspendLayout()
-        GetGroupBox28().SuspendLayout()
-        GetTemplatesPage().SuspendLayout()
-        GetGroupBox14().SuspendLayout()
-        GetGroupBox15().SuspendLayout()
-        GetSettingsPage1().SuspendLayout()
-        GetOptionsGroup18().SuspendLayout()
-        GetOptionsGroup19().SuspendLayout()
-        GetSettingsPage2().SuspendLayout()
-        GetOptionsGroup1().SuspendLayout()
-        GetOptionsGroup2().SuspendLayout()
-        GetSettingsPage3().SuspendLayout()
-        GetOptionsGroup3().SuspendLayout()
-        GetOptionsGroup4().SuspendLayout()
-        GetSettingsPage4().SuspendLayout()
-        GetOptionsGroup5().SuspendLayout()
-        GetOptionsGroup6().SuspendLayout()
-        GetSettingsPage5().SuspendLayout()
-        GetOptionsGroup7().SuspendLayout()
-        GetOptionsGroup8().SuspendLayout()
-        GetSettingsPage6().SuspendLayout()
-        GetOptionsGroup9().SuspendLayout()
-        GetOptionsGroup10().SuspendLayout()
-        GetOptionsGroup11().SuspendLayout()
-        GetSettingsPage7().SuspendLayout()
-        GetOptionsGroup12().SuspendLayout()
-        GetOptionsGroup13().SuspendLayout()
-        GetSettingsPage8().SuspendLayout()
-        GetOptionsGroup14().SuspendLayout()
-        GetOptionsGroup15().SuspendLayout()
-        GetSettingsPage9().SuspendLayout()
-        GetOptionsGroup16().SuspendLayout()
-        GetOptionsGroup17().SuspendLayout()
-        GetSettingsTabs().SuspendLayout()
-        GetTabPage5().SuspendLayout()
-        GetGroupBox10().SuspendLayout()
-        GetRegionalDescriptionGroup().SuspendLayout()
+        Me.TabPage9.SuspendLayout()
+        Me.GroupBox18.SuspendLayout()
+        Me.GroupBox19.SuspendLayout()
+        Me.TabPage3.SuspendLayout()
+        Me.GroupBox5.SuspendLayout()
+        Me.GroupBox6.SuspendLayout()
+        Me.TabPage11.SuspendLayout()
+        Me.GroupBox22.SuspendLayout()
+        Me.GroupBox23.SuspendLayout()
+        Me.TabPage13.SuspendLayout()
+        Me.GroupBox27.SuspendLayout()
+        Me.GroupBox28.SuspendLayout()
+        Me.TabPage7.SuspendLayout()
+        Me.GroupBox14.SuspendLayout()
+        Me.GroupBox15.SuspendLayout()
+        Me.TabPage8.SuspendLayout()
+        Me.GroupBox36.SuspendLayout()
+        Me.GroupBox34.SuspendLayout()
+        Me.TabPage2.SuspendLayout()
+        Me.GroupBox3.SuspendLayout()
+        Me.GroupBox4.SuspendLayout()
+        Me.TabPage10.SuspendLayout()
+        Me.GroupBox20.SuspendLayout()
+        Me.GroupBox21.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.TabPage12.SuspendLayout()
+        Me.GroupBox24.SuspendLayout()
+        Me.GroupBox25.SuspendLayout()
+        Me.TabPage4.SuspendLayout()
+        Me.GroupBox9.SuspendLayout()
+        Me.GroupBox7.SuspendLayout()
+        Me.GroupBox8.SuspendLayout()
+        Me.TabPage14.SuspendLayout()
+        Me.GroupBox29.SuspendLayout()
+        Me.GroupBox26.SuspendLayout()
+        Me.TabPage15.SuspendLayout()
+        Me.GroupBox31.SuspendLayout()
+        Me.GroupBox30.SuspendLayout()
+        Me.TabPage16.SuspendLayout()
+        Me.GroupBox32.SuspendLayout()
+        Me.GroupBox33.SuspendLayout()
+        Me.Pane.SuspendLayout()
+        Me.TabPage5.SuspendLayout()
+        Me.GroupBox10.SuspendLayout()
+        Me.GroupBox11.SuspendLayout()
         Me.SuspendLayout()
         '
-        'TreeOptions
+        'treeOptions
         '
-        GetTreeOptions().Location = New System.Drawing.Point(8, 8)
+        Me.treeOptions.Location = New System.Drawing.Point(8, 8)
         ' Control names and texts are resolved from ResourceLoader by numeric id. Where the same
         ' id appears on several controls they share one string, so editing that string changes
         ' every one of them.
-        GetTreeOptions().Name = ResourceLoader.ResolveString(1243299347)
+        Me.treeOptions.Name = ResourceLoader.ResolveString(1243299347)
         ' The tree ends at 8 + 368 = 376, the same bottom edge as the 24 px buttons placed at y
         ' 352.
-        GetTreeOptions().Size = New System.Drawing.Size(136, 368)
-        GetTreeOptions().TabIndex = 0
+        Me.treeOptions.Size = New System.Drawing.Size(136, 368)
+        Me.treeOptions.TabIndex = 0
         '
-        'OkButton
+        'cmdOK
         '
-        GetOkButton().Location = New System.Drawing.Point(278, 352)
-        GetOkButton().Name = ResourceLoader.ResolveString(1243284681)
-        GetOkButton().Size = New System.Drawing.Size(72, 24)
+        Me.cmdOK.Location = New System.Drawing.Point(278, 352)
+        Me.cmdOK.Name = ResourceLoader.ResolveString(1243284681)
+        Me.cmdOK.Size = New System.Drawing.Size(72, 24)
         ' The buttons are 72 px wide. OK ends at 350, Cancel at 358 + 72 = 430, and Apply at 436 +
         ' 72 = 508, 4 px short of the 512 px client width.
-        GetOkButton().TabIndex = 2
-        GetOkButton().Text = ResourceLoader.ResolveString(1243284677)
+        Me.cmdOK.TabIndex = 2
+        Me.cmdOK.Text = ResourceLoader.ResolveString(1243284677)
         '
-        'CancelButton
+        'cmdCancel
         '
-        GetCancelButton().Location = New System.Drawing.Point(358, 352)
-        GetCancelButton().Name = ResourceLoader.ResolveString(1243284268)
-        GetCancelButton().Size = New System.Drawing.Size(72, 24)
-        GetCancelButton().TabIndex = 3
-        GetCancelButton().Text = ResourceLoader.ResolveString(1243284700)
+        Me.cmdCancel.Location = New System.Drawing.Point(358, 352)
+        Me.cmdCancel.Name = ResourceLoader.ResolveString(1243284268)
+        Me.cmdCancel.Size = New System.Drawing.Size(72, 24)
+        Me.cmdCancel.TabIndex = 3
+        Me.cmdCancel.Text = ResourceLoader.ResolveString(1243284700)
         '
-        'HideLabel
+        'lblHide
         '
-        GetHideLabel().Location = New System.Drawing.Point(472, 360)
+        Me.lblHide.Location = New System.Drawing.Point(472, 360)
         ' No Text is set here, so this label shows nothing until code assigns one.
-        GetHideLabel().Name = ResourceLoader.ResolveString(1243299333)
-        GetHideLabel().Size = New System.Drawing.Size(32, 16)
-        GetHideLabel().TabIndex = 8
+        Me.lblHide.Name = ResourceLoader.ResolveString(1243299333)
+        Me.lblHide.Size = New System.Drawing.Size(32, 16)
+        Me.lblHide.TabIndex = 8
         '
-        'CmdApply
+        'cmdApply
         '
-        GetCmdApply().Location = New System.Drawing.Point(436, 352)
-        GetCmdApply().Name = ResourceLoader.ResolveString(1243299379)
-        GetCmdApply().Size = New System.Drawing.Size(72, 24)
-        GetCmdApply().TabIndex = 4
-        GetCmdApply().Text = ResourceLoader.ResolveString(1243299362)
+        Me.cmdApply.Location = New System.Drawing.Point(436, 352)
+        Me.cmdApply.Name = ResourceLoader.ResolveString(1243299379)
+        Me.cmdApply.Size = New System.Drawing.Size(72, 24)
+        Me.cmdApply.TabIndex = 4
+        Me.cmdApply.Text = ResourceLoader.ResolveString(1243299362)
         '
         'TabPage9
         '
-        GetTabPage9().Controls.Add(GetGroupBox18())
-        GetTabPage9().Controls.Add(GetGroupBox19())
+        Me.TabPage9.Controls.Add(Me.GroupBox18)
+        Me.TabPage9.Controls.Add(Me.GroupBox19)
         ' A TabControl sets the bounds of its pages itself. This location and size repeat what it
         ' computes, so editing them does not move or resize the page.
-        GetTabPage9().Location = New System.Drawing.Point(4, 25)
-        GetTabPage9().Name = ResourceLoader.ResolveString(1243299806)
-        GetTabPage9().Size = New System.Drawing.Size(352, 331)
-        GetTabPage9().TabIndex = 16
-        GetTabPage9().Text = ResourceLoader.ResolveString(1243299789)
-        GetTabPage9().UseVisualStyleBackColor = True
+        Me.TabPage9.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage9.Name = ResourceLoader.ResolveString(1243299806)
+        Me.TabPage9.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage9.TabIndex = 16
+        Me.TabPage9.Text = ResourceLoader.ResolveString(1243299789)
+        Me.TabPage9.UseVisualStyleBackColor = True
         '
         'GroupBox18
         '
-        GetGroupBox18().Controls.Add(GetLblDescriptionLog())
-        GetGroupBox18().Location = New System.Drawing.Point(4, 65)
-        GetGroupBox18().Name = ResourceLoader.ResolveString(1243299783)
+        Me.GroupBox18.Controls.Add(Me.lblDescriptionLog)
+        Me.GroupBox18.Location = New System.Drawing.Point(4, 65)
+        Me.GroupBox18.Name = ResourceLoader.ResolveString(1243299783)
         ' Every description group ends at y 328, for example 65 + 264 = 329 is avoided by using 64
         ' + 264, and 240 + 88 or 136 + 192 give the same. That leaves 3 px above the 331 px page
         ' bottom. Moving a group down requires shrinking it by the same amount.
-        GetGroupBox18().Size = New System.Drawing.Size(344, 264)
-        GetGroupBox18().TabIndex = 12
-        GetGroupBox18().TabStop = False
+        Me.GroupBox18.Size = New System.Drawing.Size(344, 264)
+        Me.GroupBox18.TabIndex = 12
+        Me.GroupBox18.TabStop = False
         ' This id is the caption of every description group on every page. Changing the one string
         ' it resolves to relabels all of them at once.
-        GetGroupBox18().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox18.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'LblDescriptionLog
+        'lblDescriptionLog
         '
-        GetLblDescriptionLog().Location = New System.Drawing.Point(8, 16)
-        GetLblDescriptionLog().Name = ResourceLoader.ResolveString(1243299816)
-        GetLblDescriptionLog().Size = New System.Drawing.Size(320, 224)
-        GetLblDescriptionLog().TabIndex = 5
+        Me.lblDescriptionLog.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptionLog.Name = ResourceLoader.ResolveString(1243299816)
+        Me.lblDescriptionLog.Size = New System.Drawing.Size(320, 224)
+        Me.lblDescriptionLog.TabIndex = 5
         '
         'GroupBox19
         '
-        GetGroupBox19().Controls.Add(GetTxtLogLines())
-        GetGroupBox19().Controls.Add(GetLabel19())
-        GetGroupBox19().Location = New System.Drawing.Point(4, 1)
-        GetGroupBox19().Name = ResourceLoader.ResolveString(1243299728)
-        GetGroupBox19().Size = New System.Drawing.Size(344, 55)
-        GetGroupBox19().TabIndex = 11
-        GetGroupBox19().TabStop = False
+        Me.GroupBox19.Controls.Add(Me.txtLogLines)
+        Me.GroupBox19.Controls.Add(Me.Label19)
+        Me.GroupBox19.Location = New System.Drawing.Point(4, 1)
+        Me.GroupBox19.Name = ResourceLoader.ResolveString(1243299728)
+        Me.GroupBox19.Size = New System.Drawing.Size(344, 55)
+        Me.GroupBox19.TabIndex = 11
+        Me.GroupBox19.TabStop = False
         ' The upper group on each page resolves the same id as its page tab, so the group heading
         ' and the tab text always match. The same pairing repeats on every page.
-        GetGroupBox19().Text = ResourceLoader.ResolveString(1243299789)
+        Me.GroupBox19.Text = ResourceLoader.ResolveString(1243299789)
         '
-        'TxtLogLines
+        'txtLogLines
         '
-        GetTxtLogLines().Location = New System.Drawing.Point(200, 22)
-        GetTxtLogLines().Name = ResourceLoader.ResolveString(1243299713)
-        GetTxtLogLines().Size = New System.Drawing.Size(48, 21)
-        GetTxtLogLines().TabIndex = 0
+        Me.txtLogLines.Location = New System.Drawing.Point(200, 22)
+        Me.txtLogLines.Name = ResourceLoader.ResolveString(1243299713)
+        Me.txtLogLines.Size = New System.Drawing.Size(48, 21)
+        Me.txtLogLines.TabIndex = 0
         '
         'Label19
         '
-        GetLabel19().AutoSize = True
+        Me.Label19.AutoSize = True
         ' AutoSize recomputes this label's size from the resolved text, so 178 x 13 is only the
-        ' measured size. The label ends at 8 + 178 = 186 and TxtLogLines starts at 200, leaving 14
+        ' measured size. The label ends at 8 + 178 = 186 and txtLogLines starts at 200, leaving 14
         ' px before a longer text runs under the box.
-        GetLabel19().Location = New System.Drawing.Point(8, 24)
-        GetLabel19().Name = ResourceLoader.ResolveString(1243299763)
-        GetLabel19().Size = New System.Drawing.Size(178, 13)
-        GetLabel19().TabIndex = 0
-        GetLabel19().Text = ResourceLoader.ResolveString(1243299745)
+        Me.Label19.Location = New System.Drawing.Point(8, 24)
+        Me.Label19.Name = ResourceLoader.ResolveString(1243299763)
+        Me.Label19.Size = New System.Drawing.Size(178, 13)
+        Me.Label19.TabIndex = 0
+        Me.Label19.Text = ResourceLoader.ResolveString(1243299745)
         '
         'TabPage3
         '
-        GetTabPage3().Controls.Add(GetGroupBox5())
-        GetTabPage3().Controls.Add(GetGroupBox6())
-        GetTabPage3().Location = New System.Drawing.Point(4, 25)
-        GetTabPage3().Name = ResourceLoader.ResolveString(1243299707)
-        GetTabPage3().Size = New System.Drawing.Size(352, 331)
-        GetTabPage3().TabIndex = 2
-        GetTabPage3().Text = ResourceLoader.ResolveString(1243299690)
-        GetTabPage3().UseVisualStyleBackColor = True
+        Me.TabPage3.Controls.Add(Me.GroupBox5)
+        Me.TabPage3.Controls.Add(Me.GroupBox6)
+        Me.TabPage3.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage3.Name = ResourceLoader.ResolveString(1243299707)
+        Me.TabPage3.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage3.TabIndex = 2
+        Me.TabPage3.Text = ResourceLoader.ResolveString(1243299690)
+        Me.TabPage3.UseVisualStyleBackColor = True
         '
         'GroupBox5
         '
-        GetGroupBox5().Controls.Add(GetLblDescriptionIntervals())
-        GetGroupBox5().Location = New System.Drawing.Point(4, 64)
-        GetGroupBox5().Name = ResourceLoader.ResolveString(1243299610)
-        GetGroupBox5().Size = New System.Drawing.Size(344, 264)
-        GetGroupBox5().TabIndex = 10
-        GetGroupBox5().TabStop = False
-        GetGroupBox5().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox5.Controls.Add(Me.lblDescriptionIntervals)
+        Me.GroupBox5.Location = New System.Drawing.Point(4, 64)
+        Me.GroupBox5.Name = ResourceLoader.ResolveString(1243299610)
+        Me.GroupBox5.Size = New System.Drawing.Size(344, 264)
+        Me.GroupBox5.TabIndex = 10
+        Me.GroupBox5.TabStop = False
+        Me.GroupBox5.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'LblDescriptionIntervals
+        'lblDescriptionIntervals
         '
-        GetLblDescriptionIntervals().Location = New System.Drawing.Point(8, 16)
-        GetLblDescriptionIntervals().Name = ResourceLoader.ResolveString(1243299594)
-        GetLblDescriptionIntervals().Size = New System.Drawing.Size(320, 224)
-        GetLblDescriptionIntervals().TabIndex = 5
+        Me.lblDescriptionIntervals.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptionIntervals.Name = ResourceLoader.ResolveString(1243299594)
+        Me.lblDescriptionIntervals.Size = New System.Drawing.Size(320, 224)
+        Me.lblDescriptionIntervals.TabIndex = 5
         '
         'GroupBox6
         '
-        GetGroupBox6().Controls.Add(GetCboIntervals())
-        GetGroupBox6().Controls.Add(GetLabel3())
-        GetGroupBox6().Location = New System.Drawing.Point(4, 1)
-        GetGroupBox6().Name = ResourceLoader.ResolveString(1243299624)
-        GetGroupBox6().Size = New System.Drawing.Size(344, 55)
-        GetGroupBox6().TabIndex = 9
-        GetGroupBox6().TabStop = False
-        GetGroupBox6().Text = ResourceLoader.ResolveString(1243299690)
+        Me.GroupBox6.Controls.Add(Me.cboIntervals)
+        Me.GroupBox6.Controls.Add(Me.Label3)
+        Me.GroupBox6.Location = New System.Drawing.Point(4, 1)
+        Me.GroupBox6.Name = ResourceLoader.ResolveString(1243299624)
+        Me.GroupBox6.Size = New System.Drawing.Size(344, 55)
+        Me.GroupBox6.TabIndex = 9
+        Me.GroupBox6.TabStop = False
+        Me.GroupBox6.Text = ResourceLoader.ResolveString(1243299690)
         '
-        'CboIntervals
+        'cboIntervals
         '
-        GetCboIntervals().DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        GetCboIntervals().ItemHeight = 13
-        GetCboIntervals().Location = New System.Drawing.Point(184, 21)
-        GetCboIntervals().Name = ResourceLoader.ResolveString(1243300056)
-        GetCboIntervals().Size = New System.Drawing.Size(88, 21)
-        GetCboIntervals().TabIndex = 0
+        Me.cboIntervals.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboIntervals.ItemHeight = 13
+        Me.cboIntervals.Location = New System.Drawing.Point(184, 21)
+        Me.cboIntervals.Name = ResourceLoader.ResolveString(1243300056)
+        Me.cboIntervals.Size = New System.Drawing.Size(88, 21)
+        Me.cboIntervals.TabIndex = 0
         '
         'Label3
         '
-        GetLabel3().AutoSize = True
-        ' The label ends at 8 + 160 = 168 and CboIntervals starts at 184, a 16 px gap. A longer
+        Me.Label3.AutoSize = True
+        ' The label ends at 8 + 160 = 168 and cboIntervals starts at 184, a 16 px gap. A longer
         ' resolved text grows the label toward the combo box.
-        GetLabel3().Location = New System.Drawing.Point(8, 24)
-        GetLabel3().Name = ResourceLoader.ResolveString(1243300043)
-        GetLabel3().Size = New System.Drawing.Size(160, 13)
-        GetLabel3().TabIndex = 0
-        GetLabel3().Text = ResourceLoader.ResolveString(1243300088)
+        Me.Label3.Location = New System.Drawing.Point(8, 24)
+        Me.Label3.Name = ResourceLoader.ResolveString(1243300043)
+        Me.Label3.Size = New System.Drawing.Size(160, 13)
+        Me.Label3.TabIndex = 0
+        Me.Label3.Text = ResourceLoader.ResolveString(1243300088)
         '
         'TabPage11
         '
-        GetTabPage11().Controls.Add(GetGroupBox22())
-        GetTabPage11().Controls.Add(GetGroupBox23())
-        GetTabPage11().Location = New System.Drawing.Point(4, 25)
-        GetTabPage11().Name = ResourceLoader.ResolveString(1243299996)
-        GetTabPage11().Size = New System.Drawing.Size(352, 331)
-        GetTabPage11().TabIndex = 10
-        GetTabPage11().Text = ResourceLoader.ResolveString(1243299980)
-        GetTabPage11().UseVisualStyleBackColor = True
+        Me.TabPage11.Controls.Add(Me.GroupBox22)
+        Me.TabPage11.Controls.Add(Me.GroupBox23)
+        Me.TabPage11.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage11.Name = ResourceLoader.ResolveString(1243299996)
+        Me.TabPage11.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage11.TabIndex = 10
+        Me.TabPage11.Text = ResourceLoader.ResolveString(1243299980)
+        Me.TabPage11.UseVisualStyleBackColor = True
         '
         'GroupBox22
         '
-        GetGroupBox22().Controls.Add(GetLblDescriptionSystemTray())
-        GetGroupBox22().Location = New System.Drawing.Point(4, 64)
-        GetGroupBox22().Name = ResourceLoader.ResolveString(1243300030)
-        GetGroupBox22().Size = New System.Drawing.Size(344, 264)
-        GetGroupBox22().TabIndex = 12
-        GetGroupBox22().TabStop = False
-        GetGroupBox22().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox22.Controls.Add(Me.lblDescriptionSystemTray)
+        Me.GroupBox22.Location = New System.Drawing.Point(4, 64)
+        Me.GroupBox22.Name = ResourceLoader.ResolveString(1243300030)
+        Me.GroupBox22.Size = New System.Drawing.Size(344, 264)
+        Me.GroupBox22.TabIndex = 12
+        Me.GroupBox22.TabStop = False
+        Me.GroupBox22.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'LblDescriptionSystemTray
+        'lblDescriptionSystemTray
         '
-        GetLblDescriptionSystemTray().Location = New System.Drawing.Point(8, 16)
-        GetLblDescriptionSystemTray().Name = ResourceLoader.ResolveString(1243300015)
-        GetLblDescriptionSystemTray().Size = New System.Drawing.Size(320, 224)
-        GetLblDescriptionSystemTray().TabIndex = 5
+        Me.lblDescriptionSystemTray.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptionSystemTray.Name = ResourceLoader.ResolveString(1243300015)
+        Me.lblDescriptionSystemTray.Size = New System.Drawing.Size(320, 224)
+        Me.lblDescriptionSystemTray.TabIndex = 5
         '
         'GroupBox23
         '
-        GetGroupBox23().Controls.Add(GetCboSystemTrayDoubleClick())
-        GetGroupBox23().Controls.Add(GetLabel6())
-        GetGroupBox23().Location = New System.Drawing.Point(4, 1)
-        GetGroupBox23().Name = ResourceLoader.ResolveString(1243299918)
-        GetGroupBox23().Size = New System.Drawing.Size(344, 55)
-        GetGroupBox23().TabIndex = 11
-        GetGroupBox23().TabStop = False
-        GetGroupBox23().Text = ResourceLoader.ResolveString(1243299980)
+        Me.GroupBox23.Controls.Add(Me.cboSystemTrayDoubleClick)
+        Me.GroupBox23.Controls.Add(Me.Label6)
+        Me.GroupBox23.Location = New System.Drawing.Point(4, 1)
+        Me.GroupBox23.Name = ResourceLoader.ResolveString(1243299918)
+        Me.GroupBox23.Size = New System.Drawing.Size(344, 55)
+        Me.GroupBox23.TabIndex = 11
+        Me.GroupBox23.TabStop = False
+        Me.GroupBox23.Text = ResourceLoader.ResolveString(1243299980)
         '
-        'CboSystemTrayDoubleClick
+        'cboSystemTrayDoubleClick
         '
-        GetCboSystemTrayDoubleClick().DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        GetCboSystemTrayDoubleClick().ItemHeight = 13
-        GetCboSystemTrayDoubleClick().Location = New System.Drawing.Point(160, 21)
-        GetCboSystemTrayDoubleClick().Name = ResourceLoader.ResolveString(1243299967)
-        GetCboSystemTrayDoubleClick().Size = New System.Drawing.Size(173, 21)
-        GetCboSystemTrayDoubleClick().TabIndex = 0
+        Me.cboSystemTrayDoubleClick.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboSystemTrayDoubleClick.ItemHeight = 13
+        Me.cboSystemTrayDoubleClick.Location = New System.Drawing.Point(160, 21)
+        Me.cboSystemTrayDoubleClick.Name = ResourceLoader.ResolveString(1243299967)
+        Me.cboSystemTrayDoubleClick.Size = New System.Drawing.Size(173, 21)
+        Me.cboSystemTrayDoubleClick.TabIndex = 0
         '
         'Label6
         '
-        GetLabel6().AutoSize = True
+        Me.Label6.AutoSize = True
         ' The label ends at 8 + 144 = 152 and the combo box starts at 160, leaving only 8 px for a
         ' longer resolved text.
-        GetLabel6().Location = New System.Drawing.Point(8, 24)
-        GetLabel6().Name = ResourceLoader.ResolveString(1243299870)
-        GetLabel6().Size = New System.Drawing.Size(144, 13)
-        GetLabel6().TabIndex = 0
-        GetLabel6().Text = ResourceLoader.ResolveString(1243299851)
+        Me.Label6.Location = New System.Drawing.Point(8, 24)
+        Me.Label6.Name = ResourceLoader.ResolveString(1243299870)
+        Me.Label6.Size = New System.Drawing.Size(144, 13)
+        Me.Label6.TabIndex = 0
+        Me.Label6.Text = ResourceLoader.ResolveString(1243299851)
         '
         'TabPage13
         '
-        GetTabPage13().Controls.Add(GetGroupBox27())
-        GetTabPage13().Controls.Add(GetGroupBox28())
-        GetTabPage13().Location = New System.Drawing.Point(4, 25)
-        GetTabPage13().Name = ResourceLoader.ResolveString(1243299887)
-        GetTabPage13().Size = New System.Drawing.Size(352, 331)
-        GetTabPage13().TabIndex = 12
-        GetTabPage13().Text = ResourceLoader.ResolveString(1243285280)
-        GetTabPage13().UseVisualStyleBackColor = True
+        Me.TabPage13.Controls.Add(Me.GroupBox27)
+        Me.TabPage13.Controls.Add(Me.GroupBox28)
+        Me.TabPage13.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage13.Name = ResourceLoader.ResolveString(1243299887)
+        Me.TabPage13.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage13.TabIndex = 12
+        Me.TabPage13.Text = ResourceLoader.ResolveString(1243285280)
+        Me.TabPage13.UseVisualStyleBackColor = True
         '
         'GroupBox27
         '
-        GetGroupBox27().Controls.Add(GetLblDescriptionBlacklist())
-        GetGroupBox27().Location = New System.Drawing.Point(4, 240)
-        GetGroupBox27().Name = ResourceLoader.ResolveString(1243300319)
-        GetGroupBox27().Size = New System.Drawing.Size(344, 88)
-        GetGroupBox27().TabIndex = 17
-        GetGroupBox27().TabStop = False
-        GetGroupBox27().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox27.Controls.Add(Me.lblDescriptionBlacklist)
+        Me.GroupBox27.Location = New System.Drawing.Point(4, 240)
+        Me.GroupBox27.Name = ResourceLoader.ResolveString(1243300319)
+        Me.GroupBox27.Size = New System.Drawing.Size(344, 88)
+        Me.GroupBox27.TabIndex = 17
+        Me.GroupBox27.TabStop = False
+        Me.GroupBox27.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'LblDescriptionBlacklist
+        'lblDescriptionBlacklist
         '
-        GetLblDescriptionBlacklist().Location = New System.Drawing.Point(8, 16)
-        GetLblDescriptionBlacklist().Name = ResourceLoader.ResolveString(1243300288)
-        GetLblDescriptionBlacklist().Size = New System.Drawing.Size(320, 64)
-        GetLblDescriptionBlacklist().TabIndex = 5
+        Me.lblDescriptionBlacklist.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptionBlacklist.Name = ResourceLoader.ResolveString(1243300288)
+        Me.lblDescriptionBlacklist.Size = New System.Drawing.Size(320, 64)
+        Me.lblDescriptionBlacklist.TabIndex = 5
         '
         'GroupBox28
         '
-        GetGroupBox28().Controls.Add(GetLstBlacklist())
-        GetGroupBox28().Controls.Add(GetCmdBlacklistAdd())
-        GetGroupBox28().Controls.Add(GetCmdBlacklistRemove())
-        GetGroupBox28().Controls.Add(GetCmdBlacklistModify())
-        GetGroupBox28().Location = New System.Drawing.Point(4, 2)
-        GetGroupBox28().Name = ResourceLoader.ResolveString(1243300334)
-        GetGroupBox28().Size = New System.Drawing.Size(344, 230)
-        GetGroupBox28().TabIndex = 16
-        GetGroupBox28().TabStop = False
-        GetGroupBox28().Text = ResourceLoader.ResolveString(1243285280)
+        Me.GroupBox28.Controls.Add(Me.lstBlacklist)
+        Me.GroupBox28.Controls.Add(Me.cmdBlacklistAdd)
+        Me.GroupBox28.Controls.Add(Me.cmdBlacklistRemove)
+        Me.GroupBox28.Controls.Add(Me.cmdBlacklistModify)
+        Me.GroupBox28.Location = New System.Drawing.Point(4, 2)
+        Me.GroupBox28.Name = ResourceLoader.ResolveString(1243300334)
+        Me.GroupBox28.Size = New System.Drawing.Size(344, 230)
+        Me.GroupBox28.TabIndex = 16
+        Me.GroupBox28.TabStop = False
+        Me.GroupBox28.Text = ResourceLoader.ResolveString(1243285280)
         '
-        'LstBlacklist
+        'lstBlacklist
         '
-        GetLstBlacklist().FullRowSelect = True
+        Me.lstBlacklist.FullRowSelect = True
         ' HideSelection False keeps the selected row highlighted when focus moves to the Add,
         ' Remove and Modify buttons. MultiSelect False means at most one row is selected when
         ' those buttons act.
-        GetLstBlacklist().HideSelection = False
-        GetLstBlacklist().Location = New System.Drawing.Point(8, 16)
-        GetLstBlacklist().MultiSelect = False
-        GetLstBlacklist().Name = ResourceLoader.ResolveString(1243300255)
-        GetLstBlacklist().Size = New System.Drawing.Size(328, 168)
+        Me.lstBlacklist.HideSelection = False
+        Me.lstBlacklist.Location = New System.Drawing.Point(8, 16)
+        Me.lstBlacklist.MultiSelect = False
+        Me.lstBlacklist.Name = ResourceLoader.ResolveString(1243300255)
+        Me.lstBlacklist.Size = New System.Drawing.Size(328, 168)
         ' Ascending sorting orders rows by their first-column text, so a row's index changes as
         ' other rows are added. Remove and Modify have to find a row by its selected item, not by
         ' a stored position.
-        GetLstBlacklist().Sorting = System.Windows.Forms.SortOrder.Ascending
-        GetLstBlacklist().TabIndex = 0
-        GetLstBlacklist().UseCompatibleStateImageBehavior = False
+        Me.lstBlacklist.Sorting = System.Windows.Forms.SortOrder.Ascending
+        Me.lstBlacklist.TabIndex = 0
+        Me.lstBlacklist.UseCompatibleStateImageBehavior = False
         ' Details view shows rows only under column headers, and no columns are added in this
         ' method.
-        GetLstBlacklist().View = System.Windows.Forms.View.Details
+        Me.lstBlacklist.View = System.Windows.Forms.View.Details
         '
-        'CmdBlacklistAdd
+        'cmdBlacklistAdd
         '
-        GetCmdBlacklistAdd().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetCmdBlacklistAdd().Location = New System.Drawing.Point(8, 192)
-        GetCmdBlacklistAdd().Name = ResourceLoader.ResolveString(1243300226)
-        GetCmdBlacklistAdd().Size = New System.Drawing.Size(64, 24)
-        GetCmdBlacklistAdd().TabIndex = 1
-        GetCmdBlacklistAdd().Text = ResourceLoader.ResolveString(1243290974)
+        Me.cmdBlacklistAdd.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.cmdBlacklistAdd.Location = New System.Drawing.Point(8, 192)
+        Me.cmdBlacklistAdd.Name = ResourceLoader.ResolveString(1243300226)
+        Me.cmdBlacklistAdd.Size = New System.Drawing.Size(64, 24)
+        Me.cmdBlacklistAdd.TabIndex = 1
+        Me.cmdBlacklistAdd.Text = ResourceLoader.ResolveString(1243290974)
         '
-        'CmdBlacklistRemove
+        'cmdBlacklistRemove
         '
-        GetCmdBlacklistRemove().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetCmdBlacklistRemove().Location = New System.Drawing.Point(80, 192)
-        GetCmdBlacklistRemove().Name = ResourceLoader.ResolveString(1243300264)
-        GetCmdBlacklistRemove().Size = New System.Drawing.Size(64, 24)
-        GetCmdBlacklistRemove().TabIndex = 2
-        GetCmdBlacklistRemove().Text = ResourceLoader.ResolveString(1243291007)
+        Me.cmdBlacklistRemove.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.cmdBlacklistRemove.Location = New System.Drawing.Point(80, 192)
+        Me.cmdBlacklistRemove.Name = ResourceLoader.ResolveString(1243300264)
+        Me.cmdBlacklistRemove.Size = New System.Drawing.Size(64, 24)
+        Me.cmdBlacklistRemove.TabIndex = 2
+        Me.cmdBlacklistRemove.Text = ResourceLoader.ResolveString(1243291007)
         '
-        'CmdBlacklistModify
+        'cmdBlacklistModify
         '
-        GetCmdBlacklistModify().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetCmdBlacklistModify().Location = New System.Drawing.Point(152, 192)
-        GetCmdBlacklistModify().Name = ResourceLoader.ResolveString(1243300177)
-        GetCmdBlacklistModify().Size = New System.Drawing.Size(64, 24)
-        GetCmdBlacklistModify().TabIndex = 3
-        GetCmdBlacklistModify().Text = ResourceLoader.ResolveString(1243290899)
+        Me.cmdBlacklistModify.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.cmdBlacklistModify.Location = New System.Drawing.Point(152, 192)
+        Me.cmdBlacklistModify.Name = ResourceLoader.ResolveString(1243300177)
+        Me.cmdBlacklistModify.Size = New System.Drawing.Size(64, 24)
+        Me.cmdBlacklistModify.TabIndex = 3
+        Me.cmdBlacklistModify.Text = ResourceLoader.ResolveString(1243290899)
         '
-        'TemplatesPage
+        'TabPage7
         '
-        GetTemplatesPage().Controls.Add(GetGroupBox14())
-        GetTemplatesPage().Controls.Add(GetGroupBox15())
-        GetTemplatesPage().Location = New System.Drawing.Point(4, 25)
-        GetTemplatesPage().Name = ResourceLoader.ResolveString(1243300218)
-        GetTemplatesPage().Size = New System.Drawing.Size(352, 331)
-        GetTemplatesPage().TabIndex = 6
-        GetTemplatesPage().Text = ResourceLoader.ResolveString(1243300201)
-        GetTemplatesPage().UseVisualStyleBackColor = True
+        Me.TabPage7.Controls.Add(Me.GroupBox14)
+        Me.TabPage7.Controls.Add(Me.GroupBox15)
+        Me.TabPage7.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage7.Name = ResourceLoader.ResolveString(1243300218)
+        Me.TabPage7.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage7.TabIndex = 6
+        Me.TabPage7.Text = ResourceLoader.ResolveString(1243300201)
+        Me.TabPage7.UseVisualStyleBackColor = True
         '
         'GroupBox14
         '
-        GetGroupBox14().Controls.Add(GetLblDescriptionTemplates())
-        GetGroupBox14().Location = New System.Drawing.Point(4, 136)
-        GetGroupBox14().Name = ResourceLoader.ResolveString(1243300199)
-        GetGroupBox14().Size = New System.Drawing.Size(344, 192)
-        GetGroupBox14().TabIndex = 16
-        GetGroupBox14().TabStop = False
-        GetGroupBox14().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox14.Controls.Add(Me.lblDescriptionTemplates)
+        Me.GroupBox14.Location = New System.Drawing.Point(4, 136)
+        Me.GroupBox14.Name = ResourceLoader.ResolveString(1243300199)
+        Me.GroupBox14.Size = New System.Drawing.Size(344, 192)
+        Me.GroupBox14.TabIndex = 16
+        Me.GroupBox14.TabStop = False
+        Me.GroupBox14.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'LblDescriptionTemplates
+        'lblDescriptionTemplates
         '
-        GetLblDescriptionTemplates().Location = New System.Drawing.Point(8, 16)
-        GetLblDescriptionTemplates().Name = ResourceLoader.ResolveString(1243300104)
-        GetLblDescriptionTemplates().Size = New System.Drawing.Size(320, 168)
-        GetLblDescriptionTemplates().TabIndex = 5
+        Me.lblDescriptionTemplates.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptionTemplates.Name = ResourceLoader.ResolveString(1243300104)
+        Me.lblDescriptionTemplates.Size = New System.Drawing.Size(320, 168)
+        Me.lblDescriptionTemplates.TabIndex = 5
         '
         'GroupBox15
         '
-        GetGroupBox15().Controls.Add(GetChkUseTemplate())
-        GetGroupBox15().Controls.Add(GetActionButton1())
-        GetGroupBox15().Controls.Add(GetActionButton2())
-        GetGroupBox15().Controls.Add(GetActionButton3())
-        GetGroupBox15().Controls.Add(GetCaptionLabel1())
-        GetGroupBox15().Controls.Add(GetInputTextBox1())
-        GetGroupBox15().Location = New System.Drawing.Point(4, 2)
-        GetGroupBox15().Name = ResourceLoader.ResolveString(1243300150)
-        GetGroupBox15().Size = New System.Drawing.Size(344, 126)
-        GetGroupBox15().TabIndex = 0
-        GetGroupBox15().TabStop = False
-        GetGroupBox15().Text = ResourceLoader.ResolveString(1243300135)
+        Me.GroupBox15.Controls.Add(Me.chkUseTemplate)
+        Me.GroupBox15.Controls.Add(Me.cmdTestTemplate)
+        Me.GroupBox15.Controls.Add(Me.cmdBrowseTemplate)
+        Me.GroupBox15.Controls.Add(Me.cmdEditTemplate)
+        Me.GroupBox15.Controls.Add(Me.Label2)
+        Me.GroupBox15.Controls.Add(Me.txtTemplateFilename)
+        Me.GroupBox15.Location = New System.Drawing.Point(4, 2)
+        Me.GroupBox15.Name = ResourceLoader.ResolveString(1243300150)
+        Me.GroupBox15.Size = New System.Drawing.Size(344, 126)
+        Me.GroupBox15.TabIndex = 0
+        Me.GroupBox15.TabStop = False
+        Me.GroupBox15.Text = ResourceLoader.ResolveString(1243300135)
         '
-        'ChkUseTemplate
+        'chkUseTemplate
         '
-        GetChkUseTemplate().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetChkUseTemplate().Location = New System.Drawing.Point(8, 24)
-        GetChkUseTemplate().Name = ResourceLoader.ResolveString(1243300548)
-        GetChkUseTemplate().Size = New System.Drawing.Size(328, 16)
-        GetChkUseTemplate().TabIndex = 0
-        GetChkUseTemplate().Text = ResourceLoader.ResolveString(1243300585)
+        Me.chkUseTemplate.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.chkUseTemplate.Location = New System.Drawing.Point(8, 24)
+        Me.chkUseTemplate.Name = ResourceLoader.ResolveString(1243300548)
+        Me.chkUseTemplate.Size = New System.Drawing.Size(328, 16)
+        Me.chkUseTemplate.TabIndex = 0
+        Me.chkUseTemplate.Text = ResourceLoader.ResolveString(1243300585)
         '
-        'ActionButton1
+        'cmdTestTemplate
         '
-        GetActionButton1().Location = New System.Drawing.Point(144, 84)
-        GetActionButton1().Name = ResourceLoader.ResolveString(1243300522)
-        GetActionButton1().Size = New System.Drawing.Size(56, 24)
-        GetActionButton1().TabIndex = 2
-        GetActionButton1().Text = ResourceLoader.ResolveString(1243300432)
+        Me.cmdTestTemplate.Location = New System.Drawing.Point(144, 84)
+        Me.cmdTestTemplate.Name = ResourceLoader.ResolveString(1243300522)
+        Me.cmdTestTemplate.Size = New System.Drawing.Size(56, 24)
+        Me.cmdTestTemplate.TabIndex = 2
+        Me.cmdTestTemplate.Text = ResourceLoader.ResolveString(1243300432)
         '
-        'ActionButton2
+        'cmdBrowseTemplate
         '
-        GetActionButton2().Location = New System.Drawing.Point(208, 84)
-        GetActionButton2().Name = ResourceLoader.ResolveString(1243300427)
-        GetActionButton2().Size = New System.Drawing.Size(56, 24)
-        GetActionButton2().TabIndex = 3
-        GetActionButton2().Text = ResourceLoader.ResolveString(1243300467)
+        Me.cmdBrowseTemplate.Location = New System.Drawing.Point(208, 84)
+        Me.cmdBrowseTemplate.Name = ResourceLoader.ResolveString(1243300427)
+        Me.cmdBrowseTemplate.Size = New System.Drawing.Size(56, 24)
+        Me.cmdBrowseTemplate.TabIndex = 3
+        Me.cmdBrowseTemplate.Text = ResourceLoader.ResolveString(1243300467)
         '
-        'ActionButton3
+        'cmdEditTemplate
         '
-        GetActionButton3().Location = New System.Drawing.Point(272, 84)
-        GetActionButton3().Name = ResourceLoader.ResolveString(1243300448)
-        GetActionButton3().Size = New System.Drawing.Size(56, 24)
-        GetActionButton3().TabIndex = 4
-        GetActionButton3().Text = ResourceLoader.ResolveString(1243300374)
+        Me.cmdEditTemplate.Location = New System.Drawing.Point(272, 84)
+        Me.cmdEditTemplate.Name = ResourceLoader.ResolveString(1243300448)
+        Me.cmdEditTemplate.Size = New System.Drawing.Size(56, 24)
+        Me.cmdEditTemplate.TabIndex = 4
+        Me.cmdEditTemplate.Text = ResourceLoader.ResolveString(1243300374)
         '
-        'CaptionLabel1
+        'Label2
         '
-        GetCaptionLabel1().Location = New System.Drawing.Point(8, 58)
-        GetCaptionLabel1().Name = ResourceLoader.ResolveString(1243290772)
-        GetCaptionLabel1().Size = New System.Drawing.Size(72, 16)
-        GetCaptionLabel1().TabIndex = 23
-        GetCaptionLabel1().Text = ResourceLoader.ResolveString(1243300353)
+        Me.Label2.Location = New System.Drawing.Point(8, 58)
+        Me.Label2.Name = ResourceLoader.ResolveString(1243290772)
+        Me.Label2.Size = New System.Drawing.Size(72, 16)
+        Me.Label2.TabIndex = 23
+        Me.Label2.Text = ResourceLoader.ResolveString(1243300353)
         ' A 72 px right-aligned caption at x 8 ends at 80, 8 px before its box at x 88. Every
         ' caption and label beside a text box on these pages follows this rule.
-        GetCaptionLabel1().TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'InputTextBox1
+        'txtTemplateFilename
         '
-        GetInputTextBox1().Location = New System.Drawing.Point(88, 56)
-        GetInputTextBox1().Name = ResourceLoader.ResolveString(1243300401)
-        GetInputTextBox1().Size = New System.Drawing.Size(240, 21)
-        GetInputTextBox1().TabIndex = 1
+        Me.txtTemplateFilename.Location = New System.Drawing.Point(88, 56)
+        Me.txtTemplateFilename.Name = ResourceLoader.ResolveString(1243300401)
+        Me.txtTemplateFilename.Size = New System.Drawing.Size(240, 21)
+        Me.txtTemplateFilename.TabIndex = 1
         '
-        'SettingsPage1
+        'TabPage8
         '
-        GetSettingsPage1().Controls.Add(GetOptionsGroup18())
-        GetSettingsPage1().Controls.Add(GetOptionsGroup19())
-        GetSettingsPage1().Location = New System.Drawing.Point(4, 25)
-        GetSettingsPage1().Name = ResourceLoader.ResolveString(1243300827)
-        GetSettingsPage1().Size = New System.Drawing.Size(352, 331)
-        GetSettingsPage1().TabIndex = 7
-        GetSettingsPage1().Text = ResourceLoader.ResolveString(1243300810)
-        GetSettingsPage1().UseVisualStyleBackColor = True
+        Me.TabPage8.Controls.Add(Me.GroupBox36)
+        Me.TabPage8.Controls.Add(Me.GroupBox34)
+        Me.TabPage8.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage8.Name = ResourceLoader.ResolveString(1243300827)
+        Me.TabPage8.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage8.TabIndex = 7
+        Me.TabPage8.Text = ResourceLoader.ResolveString(1243300810)
+        Me.TabPage8.UseVisualStyleBackColor = True
         '
-        'OptionsGroup18
+        'GroupBox36
         '
-        GetOptionsGroup18().Controls.Add(GetCaptionLabel16())
-        GetOptionsGroup18().Location = New System.Drawing.Point(4, 248)
-        GetOptionsGroup18().Name = ResourceLoader.ResolveString(1243300806)
-        GetOptionsGroup18().Size = New System.Drawing.Size(344, 80)
-        GetOptionsGroup18().TabIndex = 21
-        GetOptionsGroup18().TabStop = False
-        GetOptionsGroup18().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox36.Controls.Add(Me.lblDescriptionEmail)
+        Me.GroupBox36.Location = New System.Drawing.Point(4, 248)
+        Me.GroupBox36.Name = ResourceLoader.ResolveString(1243300806)
+        Me.GroupBox36.Size = New System.Drawing.Size(344, 80)
+        Me.GroupBox36.TabIndex = 21
+        Me.GroupBox36.TabStop = False
+        Me.GroupBox36.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'CaptionLabel16
+        'lblDescriptionEmail
         '
-        GetCaptionLabel16().Location = New System.Drawing.Point(8, 16)
-        GetCaptionLabel16().Name = ResourceLoader.ResolveString(1243300855)
-        GetCaptionLabel16().Size = New System.Drawing.Size(320, 60)
-        GetCaptionLabel16().TabIndex = 5
+        Me.lblDescriptionEmail.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptionEmail.Name = ResourceLoader.ResolveString(1243300855)
+        Me.lblDescriptionEmail.Size = New System.Drawing.Size(320, 60)
+        Me.lblDescriptionEmail.TabIndex = 5
         '
-        'OptionsGroup19
+        'GroupBox34
         '
-        GetOptionsGroup19().Controls.Add(GetEmailOption())
-        GetOptionsGroup19().Controls.Add(GetLabel10())
-        GetOptionsGroup19().Controls.Add(GetEmailServerPort())
-        GetOptionsGroup19().Controls.Add(GetTestMailServer())
-        GetOptionsGroup19().Controls.Add(GetLabel30())
-        GetOptionsGroup19().Controls.Add(GetLabel31())
-        GetOptionsGroup19().Controls.Add(GetLabel32())
-        GetOptionsGroup19().Controls.Add(GetEmailServer())
-        GetOptionsGroup19().Controls.Add(GetEmailPassword())
-        GetOptionsGroup19().Controls.Add(GetEmailUsername())
-        GetOptionsGroup19().Controls.Add(GetLabel28())
-        GetOptionsGroup19().Controls.Add(GetEmailAddress())
-        GetOptionsGroup19().Controls.Add(GetLabel29())
-        GetOptionsGroup19().Controls.Add(GetEmailName())
-        GetOptionsGroup19().Location = New System.Drawing.Point(4, 2)
-        GetOptionsGroup19().Name = ResourceLoader.ResolveString(1243300753)
-        GetOptionsGroup19().Size = New System.Drawing.Size(344, 240)
-        GetOptionsGroup19().TabIndex = 20
-        GetOptionsGroup19().TabStop = False
-        GetOptionsGroup19().Text = ResourceLoader.ResolveString(1243300810)
+        Me.GroupBox34.Controls.Add(Me.chkMailEnableSSL)
+        Me.GroupBox34.Controls.Add(Me.Label10)
+        Me.GroupBox34.Controls.Add(Me.txtEmailServerPort)
+        Me.GroupBox34.Controls.Add(Me.cmdTestMailServer)
+        Me.GroupBox34.Controls.Add(Me.Label30)
+        Me.GroupBox34.Controls.Add(Me.Label31)
+        Me.GroupBox34.Controls.Add(Me.Label32)
+        Me.GroupBox34.Controls.Add(Me.txtEmailServer)
+        Me.GroupBox34.Controls.Add(Me.txtEmailPassword)
+        Me.GroupBox34.Controls.Add(Me.txtEmailUsername)
+        Me.GroupBox34.Controls.Add(Me.Label28)
+        Me.GroupBox34.Controls.Add(Me.txtEmailAddress)
+        Me.GroupBox34.Controls.Add(Me.Label29)
+        Me.GroupBox34.Controls.Add(Me.txtEmailName)
+        Me.GroupBox34.Location = New System.Drawing.Point(4, 2)
+        Me.GroupBox34.Name = ResourceLoader.ResolveString(1243300753)
+        Me.GroupBox34.Size = New System.Drawing.Size(344, 240)
+        Me.GroupBox34.TabIndex = 20
+        Me.GroupBox34.TabStop = False
+        Me.GroupBox34.Text = ResourceLoader.ResolveString(1243300810)
         '
-        'EmailOption
+        'chkMailEnableSSL
         '
-        GetEmailOption().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetEmailOption().Location = New System.Drawing.Point(88, 179)
-        GetEmailOption().Name = ResourceLoader.ResolveString(1243300738)
-        GetEmailOption().Size = New System.Drawing.Size(231, 18)
-        GetEmailOption().TabIndex = 6
-        GetEmailOption().Text = ResourceLoader.ResolveString(1243300777)
+        Me.chkMailEnableSSL.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.chkMailEnableSSL.Location = New System.Drawing.Point(88, 179)
+        Me.chkMailEnableSSL.Name = ResourceLoader.ResolveString(1243300738)
+        Me.chkMailEnableSSL.Size = New System.Drawing.Size(231, 18)
+        Me.chkMailEnableSSL.TabIndex = 6
+        Me.chkMailEnableSSL.Text = ResourceLoader.ResolveString(1243300777)
         '
         'Label10
         '
-        GetLabel10().Location = New System.Drawing.Point(11, 157)
-        GetLabel10().Name = ResourceLoader.ResolveString(1243300729)
-        GetLabel10().Size = New System.Drawing.Size(69, 18)
-        GetLabel10().TabIndex = 34
-        GetLabel10().Text = ResourceLoader.ResolveString(1243300727)
-        GetLabel10().TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label10.Location = New System.Drawing.Point(11, 157)
+        Me.Label10.Name = ResourceLoader.ResolveString(1243300729)
+        Me.Label10.Size = New System.Drawing.Size(69, 18)
+        Me.Label10.TabIndex = 34
+        Me.Label10.Text = ResourceLoader.ResolveString(1243300727)
+        Me.Label10.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'EmailServerPort
+        'txtEmailServerPort
         '
-        GetEmailServerPort().Location = New System.Drawing.Point(88, 154)
-        GetEmailServerPort().Name = ResourceLoader.ResolveString(1243300634)
-        GetEmailServerPort().Size = New System.Drawing.Size(46, 21)
-        GetEmailServerPort().TabIndex = 5
+        Me.txtEmailServerPort.Location = New System.Drawing.Point(88, 154)
+        Me.txtEmailServerPort.Name = ResourceLoader.ResolveString(1243300634)
+        Me.txtEmailServerPort.Size = New System.Drawing.Size(46, 21)
+        Me.txtEmailServerPort.TabIndex = 5
         '
-        'TestMailServer
+        'cmdTestMailServer
         '
-        GetTestMailServer().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetTestMailServer().Location = New System.Drawing.Point(248, 210)
-        GetTestMailServer().Name = ResourceLoader.ResolveString(1243300611)
-        GetTestMailServer().Size = New System.Drawing.Size(80, 24)
-        GetTestMailServer().TabIndex = 7
-        GetTestMailServer().Text = ResourceLoader.ResolveString(1243300651)
+        Me.cmdTestMailServer.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.cmdTestMailServer.Location = New System.Drawing.Point(248, 210)
+        Me.cmdTestMailServer.Name = ResourceLoader.ResolveString(1243300611)
+        Me.cmdTestMailServer.Size = New System.Drawing.Size(80, 24)
+        Me.cmdTestMailServer.TabIndex = 7
+        Me.cmdTestMailServer.Text = ResourceLoader.ResolveString(1243300651)
         '
         'Label30
         '
-        GetLabel30().Location = New System.Drawing.Point(8, 109)
-        GetLabel30().Name = ResourceLoader.ResolveString(1243301087)
-        GetLabel30().Size = New System.Drawing.Size(72, 16)
-        GetLabel30().TabIndex = 32
-        GetLabel30().Text = ResourceLoader.ResolveString(1243301069)
-        GetLabel30().TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label30.Location = New System.Drawing.Point(8, 109)
+        Me.Label30.Name = ResourceLoader.ResolveString(1243301087)
+        Me.Label30.Size = New System.Drawing.Size(72, 16)
+        Me.Label30.TabIndex = 32
+        Me.Label30.Text = ResourceLoader.ResolveString(1243301069)
+        Me.Label30.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'Label31
         '
-        GetLabel31().Location = New System.Drawing.Point(8, 133)
-        GetLabel31().Name = ResourceLoader.ResolveString(1243301117)
-        GetLabel31().Size = New System.Drawing.Size(72, 16)
-        GetLabel31().TabIndex = 31
-        GetLabel31().Text = ResourceLoader.ResolveString(1243301099)
-        GetLabel31().TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label31.Location = New System.Drawing.Point(8, 133)
+        Me.Label31.Name = ResourceLoader.ResolveString(1243301117)
+        Me.Label31.Size = New System.Drawing.Size(72, 16)
+        Me.Label31.TabIndex = 31
+        Me.Label31.Text = ResourceLoader.ResolveString(1243301099)
+        Me.Label31.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'Label32
         '
-        GetLabel32().Location = New System.Drawing.Point(8, 85)
-        GetLabel32().Name = ResourceLoader.ResolveString(1243301019)
-        GetLabel32().Size = New System.Drawing.Size(72, 16)
-        GetLabel32().TabIndex = 30
-        GetLabel32().Text = ResourceLoader.ResolveString(1243301001)
-        GetLabel32().TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label32.Location = New System.Drawing.Point(8, 85)
+        Me.Label32.Name = ResourceLoader.ResolveString(1243301019)
+        Me.Label32.Size = New System.Drawing.Size(72, 16)
+        Me.Label32.TabIndex = 30
+        Me.Label32.Text = ResourceLoader.ResolveString(1243301001)
+        Me.Label32.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'EmailServer
+        'txtEmailServer
         '
-        GetEmailServer().Location = New System.Drawing.Point(88, 83)
-        GetEmailServer().Name = ResourceLoader.ResolveString(1243301052)
-        GetEmailServer().Size = New System.Drawing.Size(240, 21)
-        GetEmailServer().TabIndex = 2
+        Me.txtEmailServer.Location = New System.Drawing.Point(88, 83)
+        Me.txtEmailServer.Name = ResourceLoader.ResolveString(1243301052)
+        Me.txtEmailServer.Size = New System.Drawing.Size(240, 21)
+        Me.txtEmailServer.TabIndex = 2
         '
-        'EmailPassword
+        'txtEmailPassword
         '
-        GetEmailPassword().Font = New System.Drawing.Font(ResourceLoader.ResolveString(1243301025), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(2, Byte))
-        GetEmailPassword().Location = New System.Drawing.Point(88, 131)
-        GetEmailPassword().Name = ResourceLoader.ResolveString(1243300945)
+        Me.txtEmailPassword.Font = New System.Drawing.Font(ResourceLoader.ResolveString(1243301025), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(2, Byte))
+        Me.txtEmailPassword.Location = New System.Drawing.Point(88, 131)
+        Me.txtEmailPassword.Name = ResourceLoader.ResolveString(1243300945)
         ' The mask character is code 108, and the glyph shown for it depends on the font set
         ' above. Changing either the font or this character changes what the masked text looks
         ' like.
-        GetEmailPassword().PasswordChar = Global.Microsoft.VisualBasic.ChrW(108)
-        GetEmailPassword().Size = New System.Drawing.Size(240, 20)
-        GetEmailPassword().TabIndex = 4
+        Me.txtEmailPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(108)
+        Me.txtEmailPassword.Size = New System.Drawing.Size(240, 20)
+        Me.txtEmailPassword.TabIndex = 4
         '
-        'EmailUsername
+        'txtEmailUsername
         '
-        GetEmailUsername().Location = New System.Drawing.Point(88, 107)
-        GetEmailUsername().Name = ResourceLoader.ResolveString(1243300984)
-        GetEmailUsername().Size = New System.Drawing.Size(240, 21)
-        GetEmailUsername().TabIndex = 3
+        Me.txtEmailUsername.Location = New System.Drawing.Point(88, 107)
+        Me.txtEmailUsername.Name = ResourceLoader.ResolveString(1243300984)
+        Me.txtEmailUsername.Size = New System.Drawing.Size(240, 21)
+        Me.txtEmailUsername.TabIndex = 3
         '
         'Label28
         '
-        GetLabel28().Location = New System.Drawing.Point(8, 50)
-        GetLabel28().Name = ResourceLoader.ResolveString(1243300975)
-        GetLabel28().Size = New System.Drawing.Size(72, 16)
-        GetLabel28().TabIndex = 23
-        GetLabel28().Text = ResourceLoader.ResolveString(1243300893)
-        GetLabel28().TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label28.Location = New System.Drawing.Point(8, 50)
+        Me.Label28.Name = ResourceLoader.ResolveString(1243300975)
+        Me.Label28.Size = New System.Drawing.Size(72, 16)
+        Me.Label28.TabIndex = 23
+        Me.Label28.Text = ResourceLoader.ResolveString(1243300893)
+        Me.Label28.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'EmailAddress
+        'txtEmailAddress
         '
-        GetEmailAddress().Location = New System.Drawing.Point(88, 48)
-        GetEmailAddress().Name = ResourceLoader.ResolveString(1243300876)
-        GetEmailAddress().Size = New System.Drawing.Size(240, 21)
-        GetEmailAddress().TabIndex = 1
+        Me.txtEmailAddress.Location = New System.Drawing.Point(88, 48)
+        Me.txtEmailAddress.Name = ResourceLoader.ResolveString(1243300876)
+        Me.txtEmailAddress.Size = New System.Drawing.Size(240, 21)
+        Me.txtEmailAddress.TabIndex = 1
         '
         'Label29
         '
-        GetLabel29().Location = New System.Drawing.Point(8, 26)
-        GetLabel29().Name = ResourceLoader.ResolveString(1243300914)
-        GetLabel29().Size = New System.Drawing.Size(72, 16)
-        GetLabel29().TabIndex = 21
-        GetLabel29().Text = ResourceLoader.ResolveString(1243300896)
-        GetLabel29().TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label29.Location = New System.Drawing.Point(8, 26)
+        Me.Label29.Name = ResourceLoader.ResolveString(1243300914)
+        Me.Label29.Size = New System.Drawing.Size(72, 16)
+        Me.Label29.TabIndex = 21
+        Me.Label29.Text = ResourceLoader.ResolveString(1243300896)
+        Me.Label29.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'EmailName
+        'txtEmailName
         '
-        GetEmailName().Location = New System.Drawing.Point(88, 24)
-        GetEmailName().Name = ResourceLoader.ResolveString(1243301340)
-        GetEmailName().Size = New System.Drawing.Size(240, 21)
+        Me.txtEmailName.Location = New System.Drawing.Point(88, 24)
+        Me.txtEmailName.Name = ResourceLoader.ResolveString(1243301340)
+        Me.txtEmailName.Size = New System.Drawing.Size(240, 21)
         ' Tab order in this group runs from top to bottom: name 0, address 1, server 2, username
         ' 3, password 4, port 5, option 6, test button 7. Each label sits 2 px below its box's top
         ' so the texts line up.
-        GetEmailName().TabIndex = 0
+        Me.txtEmailName.TabIndex = 0
         '
-        'SettingsPage2
+        'TabPage2
         '
-        GetSettingsPage2().Controls.Add(GetOptionsGroup1())
-        GetSettingsPage2().Controls.Add(GetOptionsGroup2())
-        GetSettingsPage2().Location = New System.Drawing.Point(4, 25)
-        GetSettingsPage2().Name = ResourceLoader.ResolveString(1243301327)
-        GetSettingsPage2().Size = New System.Drawing.Size(352, 331)
-        GetSettingsPage2().TabIndex = 1
-        GetSettingsPage2().Text = ResourceLoader.ResolveString(1243301374)
-        GetSettingsPage2().UseVisualStyleBackColor = True
+        Me.TabPage2.Controls.Add(Me.GroupBox3)
+        Me.TabPage2.Controls.Add(Me.GroupBox4)
+        Me.TabPage2.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage2.Name = ResourceLoader.ResolveString(1243301327)
+        Me.TabPage2.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage2.TabIndex = 1
+        Me.TabPage2.Text = ResourceLoader.ResolveString(1243301374)
+        Me.TabPage2.UseVisualStyleBackColor = True
         '
-        'OptionsGroup1
+        'GroupBox3
         '
-        GetOptionsGroup1().Controls.Add(GetCaptionLabel2())
-        GetOptionsGroup1().Location = New System.Drawing.Point(4, 160)
-        GetOptionsGroup1().Name = ResourceLoader.ResolveString(1243301346)
-        GetOptionsGroup1().Size = New System.Drawing.Size(344, 168)
-        GetOptionsGroup1().TabIndex = 12
-        GetOptionsGroup1().TabStop = False
-        GetOptionsGroup1().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox3.Controls.Add(Me.lblDescriptionNotifications)
+        Me.GroupBox3.Location = New System.Drawing.Point(4, 160)
+        Me.GroupBox3.Name = ResourceLoader.ResolveString(1243301346)
+        Me.GroupBox3.Size = New System.Drawing.Size(344, 168)
+        Me.GroupBox3.TabIndex = 12
+        Me.GroupBox3.TabStop = False
+        Me.GroupBox3.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'CaptionLabel2
+        'lblDescriptionNotifications
         '
-        GetCaptionLabel2().Location = New System.Drawing.Point(8, 16)
-        GetCaptionLabel2().Name = ResourceLoader.ResolveString(1243301266)
-        GetCaptionLabel2().Size = New System.Drawing.Size(320, 136)
-        GetCaptionLabel2().TabIndex = 5
+        Me.lblDescriptionNotifications.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptionNotifications.Name = ResourceLoader.ResolveString(1243301266)
+        Me.lblDescriptionNotifications.Size = New System.Drawing.Size(320, 136)
+        Me.lblDescriptionNotifications.TabIndex = 5
         '
-        'OptionsGroup2
+        'GroupBox4
         '
-        GetOptionsGroup2().Controls.Add(GetItemsList1())
-        GetOptionsGroup2().Location = New System.Drawing.Point(4, 1)
-        GetOptionsGroup2().Name = ResourceLoader.ResolveString(1243301300)
-        GetOptionsGroup2().Size = New System.Drawing.Size(344, 151)
-        GetOptionsGroup2().TabIndex = 11
-        GetOptionsGroup2().TabStop = False
-        GetOptionsGroup2().Text = ResourceLoader.ResolveString(1243301374)
+        Me.GroupBox4.Controls.Add(Me.lstNotifications)
+        Me.GroupBox4.Location = New System.Drawing.Point(4, 1)
+        Me.GroupBox4.Name = ResourceLoader.ResolveString(1243301300)
+        Me.GroupBox4.Size = New System.Drawing.Size(344, 151)
+        Me.GroupBox4.TabIndex = 11
+        Me.GroupBox4.TabStop = False
+        Me.GroupBox4.Text = ResourceLoader.ResolveString(1243301374)
         '
-        'ItemsList1
+        'lstNotifications
         '
-        GetItemsList1().Location = New System.Drawing.Point(8, 16)
+        Me.lstNotifications.Location = New System.Drawing.Point(8, 16)
         ' CheckOnClick keeps its default of False, so the first click on an item selects it and a
-        ' second click toggles its check. The same applies to ItemsList2.
-        GetItemsList1().Name = ResourceLoader.ResolveString(1243301284)
-        GetItemsList1().Size = New System.Drawing.Size(328, 116)
-        GetItemsList1().TabIndex = 0
+        ' second click toggles its check. The same applies to lstGeneral.
+        Me.lstNotifications.Name = ResourceLoader.ResolveString(1243301284)
+        Me.lstNotifications.Size = New System.Drawing.Size(328, 116)
+        Me.lstNotifications.TabIndex = 0
         '
-        'SettingsPage3
+        'TabPage10
         '
-        GetSettingsPage3().Controls.Add(GetOptionsGroup3())
-        GetSettingsPage3().Controls.Add(GetOptionsGroup4())
-        GetSettingsPage3().Location = New System.Drawing.Point(4, 25)
-        GetSettingsPage3().Name = ResourceLoader.ResolveString(1243301195)
-        GetSettingsPage3().Size = New System.Drawing.Size(352, 331)
-        GetSettingsPage3().TabIndex = 9
-        GetSettingsPage3().Text = ResourceLoader.ResolveString(1243301243)
-        GetSettingsPage3().UseVisualStyleBackColor = True
+        Me.TabPage10.Controls.Add(Me.GroupBox20)
+        Me.TabPage10.Controls.Add(Me.GroupBox21)
+        Me.TabPage10.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage10.Name = ResourceLoader.ResolveString(1243301195)
+        Me.TabPage10.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage10.TabIndex = 9
+        Me.TabPage10.Text = ResourceLoader.ResolveString(1243301243)
+        Me.TabPage10.UseVisualStyleBackColor = True
         '
-        'OptionsGroup3
+        'GroupBox20
         '
-        GetOptionsGroup3().Controls.Add(GetCaptionLabel3())
-        GetOptionsGroup3().Location = New System.Drawing.Point(0, 121)
-        GetOptionsGroup3().Name = ResourceLoader.ResolveString(1243301239)
-        GetOptionsGroup3().Size = New System.Drawing.Size(344, 207)
-        GetOptionsGroup3().TabIndex = 18
-        GetOptionsGroup3().TabStop = False
-        GetOptionsGroup3().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox20.Controls.Add(Me.lblDescriptionProxy)
+        Me.GroupBox20.Location = New System.Drawing.Point(0, 121)
+        Me.GroupBox20.Name = ResourceLoader.ResolveString(1243301239)
+        Me.GroupBox20.Size = New System.Drawing.Size(344, 207)
+        Me.GroupBox20.TabIndex = 18
+        Me.GroupBox20.TabStop = False
+        Me.GroupBox20.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'CaptionLabel3
+        'lblDescriptionProxy
         '
-        GetCaptionLabel3().Location = New System.Drawing.Point(8, 16)
-        GetCaptionLabel3().Name = ResourceLoader.ResolveString(1243301144)
-        GetCaptionLabel3().Size = New System.Drawing.Size(320, 104)
-        GetCaptionLabel3().TabIndex = 5
+        Me.lblDescriptionProxy.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptionProxy.Name = ResourceLoader.ResolveString(1243301144)
+        Me.lblDescriptionProxy.Size = New System.Drawing.Size(320, 104)
+        Me.lblDescriptionProxy.TabIndex = 5
         '
-        'OptionsGroup4
+        'GroupBox21
         '
-        GetOptionsGroup4().Controls.Add(GetCaptionLabel4())
-        GetOptionsGroup4().Controls.Add(GetToggleCheckBox1())
-        GetOptionsGroup4().Controls.Add(GetInputTextBox2())
-        GetOptionsGroup4().Controls.Add(GetInputTextBox3())
-        GetOptionsGroup4().Controls.Add(GetCaptionLabel5())
-        GetOptionsGroup4().Location = New System.Drawing.Point(4, 2)
-        GetOptionsGroup4().Name = ResourceLoader.ResolveString(1243301122)
-        GetOptionsGroup4().Size = New System.Drawing.Size(344, 113)
-        GetOptionsGroup4().TabIndex = 17
-        GetOptionsGroup4().TabStop = False
-        GetOptionsGroup4().Text = ResourceLoader.ResolveString(1243301243)
+        Me.GroupBox21.Controls.Add(Me.lblProxyPort)
+        Me.GroupBox21.Controls.Add(Me.chkUseProxy)
+        Me.GroupBox21.Controls.Add(Me.txtProxyPort)
+        Me.GroupBox21.Controls.Add(Me.txtProxyAddress)
+        Me.GroupBox21.Controls.Add(Me.lblProxyAddress)
+        Me.GroupBox21.Location = New System.Drawing.Point(4, 2)
+        Me.GroupBox21.Name = ResourceLoader.ResolveString(1243301122)
+        Me.GroupBox21.Size = New System.Drawing.Size(344, 113)
+        Me.GroupBox21.TabIndex = 17
+        Me.GroupBox21.TabStop = False
+        Me.GroupBox21.Text = ResourceLoader.ResolveString(1243301243)
         '
-        'CaptionLabel4
+        'lblProxyPort
         '
-        GetCaptionLabel4().Location = New System.Drawing.Point(8, 82)
-        GetCaptionLabel4().Name = ResourceLoader.ResolveString(1243301171)
-        GetCaptionLabel4().Size = New System.Drawing.Size(72, 16)
-        GetCaptionLabel4().TabIndex = 17
-        GetCaptionLabel4().Text = ResourceLoader.ResolveString(1243301158)
-        GetCaptionLabel4().TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblProxyPort.Location = New System.Drawing.Point(8, 82)
+        Me.lblProxyPort.Name = ResourceLoader.ResolveString(1243301171)
+        Me.lblProxyPort.Size = New System.Drawing.Size(72, 16)
+        Me.lblProxyPort.TabIndex = 17
+        Me.lblProxyPort.Text = ResourceLoader.ResolveString(1243301158)
+        Me.lblProxyPort.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'ToggleCheckBox1
+        'chkUseProxy
         '
-        GetToggleCheckBox1().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetToggleCheckBox1().Location = New System.Drawing.Point(9, 24)
-        GetToggleCheckBox1().Name = ResourceLoader.ResolveString(1243301586)
-        GetToggleCheckBox1().Size = New System.Drawing.Size(167, 16)
-        GetToggleCheckBox1().TabIndex = 0
-        GetToggleCheckBox1().Text = ResourceLoader.ResolveString(1243301572)
+        Me.chkUseProxy.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.chkUseProxy.Location = New System.Drawing.Point(9, 24)
+        Me.chkUseProxy.Name = ResourceLoader.ResolveString(1243301586)
+        Me.chkUseProxy.Size = New System.Drawing.Size(167, 16)
+        Me.chkUseProxy.TabIndex = 0
+        Me.chkUseProxy.Text = ResourceLoader.ResolveString(1243301572)
         '
-        'InputTextBox2
+        'txtProxyPort
         '
-        GetInputTextBox2().Location = New System.Drawing.Point(88, 80)
-        GetInputTextBox2().Name = ResourceLoader.ResolveString(1243301605)
-        GetInputTextBox2().Size = New System.Drawing.Size(48, 21)
-        GetInputTextBox2().TabIndex = 2
+        Me.txtProxyPort.Location = New System.Drawing.Point(88, 80)
+        Me.txtProxyPort.Name = ResourceLoader.ResolveString(1243301605)
+        Me.txtProxyPort.Size = New System.Drawing.Size(48, 21)
+        Me.txtProxyPort.TabIndex = 2
         '
-        'InputTextBox3
+        'txtProxyAddress
         '
-        GetInputTextBox3().Location = New System.Drawing.Point(88, 56)
-        GetInputTextBox3().Name = ResourceLoader.ResolveString(1243301512)
-        GetInputTextBox3().Size = New System.Drawing.Size(240, 21)
-        GetInputTextBox3().TabIndex = 1
+        Me.txtProxyAddress.Location = New System.Drawing.Point(88, 56)
+        Me.txtProxyAddress.Name = ResourceLoader.ResolveString(1243301512)
+        Me.txtProxyAddress.Size = New System.Drawing.Size(240, 21)
+        Me.txtProxyAddress.TabIndex = 1
         '
-        'CaptionLabel5
+        'lblProxyAddress
         '
-        GetCaptionLabel5().Location = New System.Drawing.Point(8, 58)
-        GetCaptionLabel5().Name = ResourceLoader.ResolveString(1243301566)
-        GetCaptionLabel5().Size = New System.Drawing.Size(72, 16)
-        GetCaptionLabel5().TabIndex = 4
+        Me.lblProxyAddress.Location = New System.Drawing.Point(8, 58)
+        Me.lblProxyAddress.Name = ResourceLoader.ResolveString(1243301566)
+        Me.lblProxyAddress.Size = New System.Drawing.Size(72, 16)
+        Me.lblProxyAddress.TabIndex = 4
         ' This caption resolves the same text id as Label28 on the mail page.
-        GetCaptionLabel5().Text = ResourceLoader.ResolveString(1243300893)
-        GetCaptionLabel5().TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblProxyAddress.Text = ResourceLoader.ResolveString(1243300893)
+        Me.lblProxyAddress.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'SettingsPage4
+        'TabPage1
         '
-        GetSettingsPage4().Controls.Add(GetOptionsGroup5())
-        GetSettingsPage4().Controls.Add(GetOptionsGroup6())
-        GetSettingsPage4().Location = New System.Drawing.Point(4, 25)
-        GetSettingsPage4().Name = ResourceLoader.ResolveString(1243301540)
-        GetSettingsPage4().Size = New System.Drawing.Size(352, 331)
-        GetSettingsPage4().TabIndex = 0
-        GetSettingsPage4().Text = ResourceLoader.ResolveString(1243301459)
-        GetSettingsPage4().UseVisualStyleBackColor = True
+        Me.TabPage1.Controls.Add(Me.GroupBox2)
+        Me.TabPage1.Controls.Add(Me.GroupBox1)
+        Me.TabPage1.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage1.Name = ResourceLoader.ResolveString(1243301540)
+        Me.TabPage1.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage1.TabIndex = 0
+        Me.TabPage1.Text = ResourceLoader.ResolveString(1243301459)
+        Me.TabPage1.UseVisualStyleBackColor = True
         '
-        'OptionsGroup5
+        'GroupBox2
         '
-        GetOptionsGroup5().Controls.Add(GetCaptionLabel6())
-        GetOptionsGroup5().Location = New System.Drawing.Point(4, 201)
-        GetOptionsGroup5().Name = ResourceLoader.ResolveString(1243301441)
-        GetOptionsGroup5().Size = New System.Drawing.Size(344, 127)
-        GetOptionsGroup5().TabIndex = 10
-        GetOptionsGroup5().TabStop = False
-        GetOptionsGroup5().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox2.Controls.Add(Me.lblDescriptionGeneral)
+        Me.GroupBox2.Location = New System.Drawing.Point(4, 201)
+        Me.GroupBox2.Name = ResourceLoader.ResolveString(1243301441)
+        Me.GroupBox2.Size = New System.Drawing.Size(344, 127)
+        Me.GroupBox2.TabIndex = 10
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'CaptionLabel6
+        'lblDescriptionGeneral
         '
-        GetCaptionLabel6().Location = New System.Drawing.Point(8, 16)
-        GetCaptionLabel6().Name = ResourceLoader.ResolveString(1243301489)
-        GetCaptionLabel6().Size = New System.Drawing.Size(320, 101)
-        GetCaptionLabel6().TabIndex = 5
+        Me.lblDescriptionGeneral.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptionGeneral.Name = ResourceLoader.ResolveString(1243301489)
+        Me.lblDescriptionGeneral.Size = New System.Drawing.Size(320, 101)
+        Me.lblDescriptionGeneral.TabIndex = 5
         '
-        'OptionsGroup6
+        'GroupBox1
         '
-        GetOptionsGroup6().Controls.Add(GetItemsList2())
-        GetOptionsGroup6().Location = New System.Drawing.Point(4, 1)
-        GetOptionsGroup6().Name = ResourceLoader.ResolveString(1243291186)
-        GetOptionsGroup6().Size = New System.Drawing.Size(344, 194)
-        GetOptionsGroup6().TabIndex = 9
-        GetOptionsGroup6().TabStop = False
-        GetOptionsGroup6().Text = ResourceLoader.ResolveString(1243301459)
+        Me.GroupBox1.Controls.Add(Me.lstGeneral)
+        Me.GroupBox1.Location = New System.Drawing.Point(4, 1)
+        Me.GroupBox1.Name = ResourceLoader.ResolveString(1243291186)
+        Me.GroupBox1.Size = New System.Drawing.Size(344, 194)
+        Me.GroupBox1.TabIndex = 9
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = ResourceLoader.ResolveString(1243301459)
         '
-        'ItemsList2
+        'lstGeneral
         '
-        GetItemsList2().Location = New System.Drawing.Point(8, 16)
-        GetItemsList2().Name = ResourceLoader.ResolveString(1243301405)
-        GetItemsList2().Size = New System.Drawing.Size(328, 164)
-        GetItemsList2().TabIndex = 0
+        Me.lstGeneral.Location = New System.Drawing.Point(8, 16)
+        Me.lstGeneral.Name = ResourceLoader.ResolveString(1243301405)
+        Me.lstGeneral.Size = New System.Drawing.Size(328, 164)
+        Me.lstGeneral.TabIndex = 0
         '
-        'SettingsPage5
+        'TabPage12
         '
-        GetSettingsPage5().Controls.Add(GetOptionsGroup7())
-        GetSettingsPage5().Controls.Add(GetOptionsGroup8())
-        GetSettingsPage5().Location = New System.Drawing.Point(4, 25)
-        GetSettingsPage5().Name = ResourceLoader.ResolveString(1243301390)
-        GetSettingsPage5().Size = New System.Drawing.Size(352, 331)
-        GetSettingsPage5().TabIndex = 11
-        GetSettingsPage5().Text = ResourceLoader.ResolveString(1243301438)
-        GetSettingsPage5().UseVisualStyleBackColor = True
+        Me.TabPage12.Controls.Add(Me.GroupBox24)
+        Me.TabPage12.Controls.Add(Me.GroupBox25)
+        Me.TabPage12.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage12.Name = ResourceLoader.ResolveString(1243301390)
+        Me.TabPage12.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage12.TabIndex = 11
+        Me.TabPage12.Text = ResourceLoader.ResolveString(1243301438)
+        Me.TabPage12.UseVisualStyleBackColor = True
         '
-        'OptionsGroup7
+        'GroupBox24
         '
-        GetOptionsGroup7().Controls.Add(GetCaptionLabel7())
-        GetOptionsGroup7().Location = New System.Drawing.Point(4, 104)
-        GetOptionsGroup7().Name = ResourceLoader.ResolveString(1243301423)
-        GetOptionsGroup7().Size = New System.Drawing.Size(344, 224)
-        GetOptionsGroup7().TabIndex = 18
-        GetOptionsGroup7().TabStop = False
-        GetOptionsGroup7().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox24.Controls.Add(Me.lblDescriptionRequesting)
+        Me.GroupBox24.Location = New System.Drawing.Point(4, 104)
+        Me.GroupBox24.Name = ResourceLoader.ResolveString(1243301423)
+        Me.GroupBox24.Size = New System.Drawing.Size(344, 224)
+        Me.GroupBox24.TabIndex = 18
+        Me.GroupBox24.TabStop = False
+        Me.GroupBox24.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'CaptionLabel7
+        'lblDescriptionRequesting
         '
-        GetCaptionLabel7().Location = New System.Drawing.Point(8, 16)
-        GetCaptionLabel7().Name = ResourceLoader.ResolveString(1243301840)
-        GetCaptionLabel7().Size = New System.Drawing.Size(320, 200)
-        GetCaptionLabel7().TabIndex = 5
+        Me.lblDescriptionRequesting.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptionRequesting.Name = ResourceLoader.ResolveString(1243301840)
+        Me.lblDescriptionRequesting.Size = New System.Drawing.Size(320, 200)
+        Me.lblDescriptionRequesting.TabIndex = 5
         '
-        'OptionsGroup8
+        'GroupBox25
         '
-        GetOptionsGroup8().Controls.Add(GetActionButton4())
-        GetOptionsGroup8().Controls.Add(GetActionButton5())
-        GetOptionsGroup8().Controls.Add(GetActionButton6())
-        GetOptionsGroup8().Controls.Add(GetCaptionLabel8())
-        GetOptionsGroup8().Controls.Add(GetInputTextBox4())
-        GetOptionsGroup8().Location = New System.Drawing.Point(4, 2)
-        GetOptionsGroup8().Name = ResourceLoader.ResolveString(1243301887)
-        GetOptionsGroup8().Size = New System.Drawing.Size(344, 94)
-        GetOptionsGroup8().TabIndex = 17
-        GetOptionsGroup8().TabStop = False
-        GetOptionsGroup8().Text = ResourceLoader.ResolveString(1243301856)
+        Me.GroupBox25.Controls.Add(Me.cmdTestTemplateRequesting)
+        Me.GroupBox25.Controls.Add(Me.cmdBrowseTemplateRequesting)
+        Me.GroupBox25.Controls.Add(Me.cmdEditTemplateRequesting)
+        Me.GroupBox25.Controls.Add(Me.Label9)
+        Me.GroupBox25.Controls.Add(Me.txtTemplateFilenameRequesting)
+        Me.GroupBox25.Location = New System.Drawing.Point(4, 2)
+        Me.GroupBox25.Name = ResourceLoader.ResolveString(1243301887)
+        Me.GroupBox25.Size = New System.Drawing.Size(344, 94)
+        Me.GroupBox25.TabIndex = 17
+        Me.GroupBox25.TabStop = False
+        Me.GroupBox25.Text = ResourceLoader.ResolveString(1243301856)
         '
-        'ActionButton4
+        'cmdTestTemplateRequesting
         '
-        GetActionButton4().Location = New System.Drawing.Point(144, 56)
-        GetActionButton4().Name = ResourceLoader.ResolveString(1243301760)
-        GetActionButton4().Size = New System.Drawing.Size(56, 24)
-        GetActionButton4().TabIndex = 1
-        GetActionButton4().Text = ResourceLoader.ResolveString(1243300432)
+        Me.cmdTestTemplateRequesting.Location = New System.Drawing.Point(144, 56)
+        Me.cmdTestTemplateRequesting.Name = ResourceLoader.ResolveString(1243301760)
+        Me.cmdTestTemplateRequesting.Size = New System.Drawing.Size(56, 24)
+        Me.cmdTestTemplateRequesting.TabIndex = 1
+        Me.cmdTestTemplateRequesting.Text = ResourceLoader.ResolveString(1243300432)
         '
-        'ActionButton5
+        'cmdBrowseTemplateRequesting
         '
-        GetActionButton5().Location = New System.Drawing.Point(208, 56)
-        GetActionButton5().Name = ResourceLoader.ResolveString(1243301792)
-        GetActionButton5().Size = New System.Drawing.Size(56, 24)
-        GetActionButton5().TabIndex = 2
-        GetActionButton5().Text = ResourceLoader.ResolveString(1243300467)
+        Me.cmdBrowseTemplateRequesting.Location = New System.Drawing.Point(208, 56)
+        Me.cmdBrowseTemplateRequesting.Name = ResourceLoader.ResolveString(1243301792)
+        Me.cmdBrowseTemplateRequesting.Size = New System.Drawing.Size(56, 24)
+        Me.cmdBrowseTemplateRequesting.TabIndex = 2
+        Me.cmdBrowseTemplateRequesting.Text = ResourceLoader.ResolveString(1243300467)
         '
-        'ActionButton6
+        'cmdEditTemplateRequesting
         '
-        GetActionButton6().Location = New System.Drawing.Point(272, 56)
-        GetActionButton6().Name = ResourceLoader.ResolveString(1243301698)
-        GetActionButton6().Size = New System.Drawing.Size(56, 24)
-        GetActionButton6().TabIndex = 3
-        GetActionButton6().Text = ResourceLoader.ResolveString(1243300374)
+        Me.cmdEditTemplateRequesting.Location = New System.Drawing.Point(272, 56)
+        Me.cmdEditTemplateRequesting.Name = ResourceLoader.ResolveString(1243301698)
+        Me.cmdEditTemplateRequesting.Size = New System.Drawing.Size(56, 24)
+        Me.cmdEditTemplateRequesting.TabIndex = 3
+        Me.cmdEditTemplateRequesting.Text = ResourceLoader.ResolveString(1243300374)
         '
-        'CaptionLabel8
+        'Label9
         '
-        GetCaptionLabel8().Location = New System.Drawing.Point(8, 24)
-        GetCaptionLabel8().Name = ResourceLoader.ResolveString(1243301730)
-        GetCaptionLabel8().Size = New System.Drawing.Size(72, 16)
-        GetCaptionLabel8().TabIndex = 23
-        GetCaptionLabel8().Text = ResourceLoader.ResolveString(1243300353)
-        GetCaptionLabel8().TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label9.Location = New System.Drawing.Point(8, 24)
+        Me.Label9.Name = ResourceLoader.ResolveString(1243301730)
+        Me.Label9.Size = New System.Drawing.Size(72, 16)
+        Me.Label9.TabIndex = 23
+        Me.Label9.Text = ResourceLoader.ResolveString(1243300353)
+        Me.Label9.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'InputTextBox4
+        'txtTemplateFilenameRequesting
         '
-        GetInputTextBox4().Location = New System.Drawing.Point(88, 24)
-        GetInputTextBox4().Name = ResourceLoader.ResolveString(1243301663)
-        GetInputTextBox4().Size = New System.Drawing.Size(240, 21)
-        GetInputTextBox4().TabIndex = 0
+        Me.txtTemplateFilenameRequesting.Location = New System.Drawing.Point(88, 24)
+        Me.txtTemplateFilenameRequesting.Name = ResourceLoader.ResolveString(1243301663)
+        Me.txtTemplateFilenameRequesting.Size = New System.Drawing.Size(240, 21)
+        Me.txtTemplateFilenameRequesting.TabIndex = 0
         '
-        'SettingsPage6
+        'TabPage4
         '
-        GetSettingsPage6().Controls.Add(GetPostTitleAsComment())
-        GetSettingsPage6().Controls.Add(GetOptionsGroup9())
-        GetSettingsPage6().Controls.Add(GetOptionsGroup10())
-        GetSettingsPage6().Controls.Add(GetOptionsGroup11())
-        GetSettingsPage6().Location = New System.Drawing.Point(4, 25)
-        GetSettingsPage6().Name = ResourceLoader.ResolveString(1243301683)
-        GetSettingsPage6().Size = New System.Drawing.Size(352, 331)
-        GetSettingsPage6().TabIndex = 3
-        GetSettingsPage6().Text = ResourceLoader.ResolveString(1243298299)
-        GetSettingsPage6().UseVisualStyleBackColor = True
+        Me.TabPage4.Controls.Add(Me.chkPostTitleAsComment)
+        Me.TabPage4.Controls.Add(Me.GroupBox9)
+        Me.TabPage4.Controls.Add(Me.GroupBox7)
+        Me.TabPage4.Controls.Add(Me.GroupBox8)
+        Me.TabPage4.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage4.Name = ResourceLoader.ResolveString(1243301683)
+        Me.TabPage4.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage4.TabIndex = 3
+        Me.TabPage4.Text = ResourceLoader.ResolveString(1243298299)
+        Me.TabPage4.UseVisualStyleBackColor = True
         '
-        'PostTitleAsComment
+        'chkPostTitleAsComment
         '
-        GetPostTitleAsComment().FlatStyle = System.Windows.Forms.FlatStyle.System
-        ' This check box sits directly on the page between two groups. OptionsGroup9 ends at 137 +
-        ' 99 = 236 and OptionsGroup10 starts at 263, so the 16 px check box at 241 fits in the
+        Me.chkPostTitleAsComment.FlatStyle = System.Windows.Forms.FlatStyle.System
+        ' This check box sits directly on the page between two groups. GroupBox9 ends at 137 +
+        ' 99 = 236 and GroupBox7 starts at 263, so the 16 px check box at 241 fits in the
         ' gap.
-        GetPostTitleAsComment().Location = New System.Drawing.Point(12, 241)
-        GetPostTitleAsComment().Name = ResourceLoader.ResolveString(1243301666)
-        GetPostTitleAsComment().Size = New System.Drawing.Size(328, 16)
-        GetPostTitleAsComment().TabIndex = 3
-        GetPostTitleAsComment().Text = ResourceLoader.ResolveString(1243302094)
+        Me.chkPostTitleAsComment.Location = New System.Drawing.Point(12, 241)
+        Me.chkPostTitleAsComment.Name = ResourceLoader.ResolveString(1243301666)
+        Me.chkPostTitleAsComment.Size = New System.Drawing.Size(328, 16)
+        Me.chkPostTitleAsComment.TabIndex = 3
+        Me.chkPostTitleAsComment.Text = ResourceLoader.ResolveString(1243302094)
         '
-        'OptionsGroup9
+        'GroupBox9
         '
-        GetOptionsGroup9().Controls.Add(GetLabel4())
-        GetOptionsGroup9().Controls.Add(GetLabel1())
-        GetOptionsGroup9().Controls.Add(GetDefaultBuyingComment())
-        GetOptionsGroup9().Controls.Add(GetRandomFeedback())
-        GetOptionsGroup9().Controls.Add(GetSelectionBox1())
-        GetOptionsGroup9().Location = New System.Drawing.Point(3, 137)
-        GetOptionsGroup9().Name = ResourceLoader.ResolveString(1243302030)
-        GetOptionsGroup9().Size = New System.Drawing.Size(344, 99)
+        Me.GroupBox9.Controls.Add(Me.Label4)
+        Me.GroupBox9.Controls.Add(Me.Label1)
+        Me.GroupBox9.Controls.Add(Me.cboDefaultBuyingComment)
+        Me.GroupBox9.Controls.Add(Me.chkRandomFeedback)
+        Me.GroupBox9.Controls.Add(Me.cboDefaultSellingComment)
+        Me.GroupBox9.Location = New System.Drawing.Point(3, 137)
+        Me.GroupBox9.Name = ResourceLoader.ResolveString(1243302030)
+        Me.GroupBox9.Size = New System.Drawing.Size(344, 99)
         ' Tab order on this page follows TabIndex, not the order the controls were added. It runs
-        ' OptionsGroup10 (0), OptionsGroup11 (1), this group (2), then PostTitleAsComment (3).
-        ' OptionsGroup10 holds only a label, so focus first lands in the account list.
-        GetOptionsGroup9().TabIndex = 2
-        GetOptionsGroup9().TabStop = False
-        GetOptionsGroup9().Text = ResourceLoader.ResolveString(1243302078)
+        ' GroupBox7 (0), GroupBox8 (1), this group (2), then chkPostTitleAsComment (3).
+        ' GroupBox7 holds only a label, so focus first lands in the account list.
+        Me.GroupBox9.TabIndex = 2
+        Me.GroupBox9.TabStop = False
+        Me.GroupBox9.Text = ResourceLoader.ResolveString(1243302078)
         '
         'Label4
         '
-        GetLabel4().AutoSize = True
-        GetLabel4().Location = New System.Drawing.Point(24, 71)
-        GetLabel4().Name = ResourceLoader.ResolveString(1243302053)
-        GetLabel4().Size = New System.Drawing.Size(43, 13)
-        GetLabel4().TabIndex = 27
-        GetLabel4().Text = ResourceLoader.ResolveString(1243301970)
-        GetLabel4().TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(24, 71)
+        Me.Label4.Name = ResourceLoader.ResolveString(1243302053)
+        Me.Label4.Size = New System.Drawing.Size(43, 13)
+        Me.Label4.TabIndex = 27
+        Me.Label4.Text = ResourceLoader.ResolveString(1243301970)
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'Label1
         '
-        GetLabel1().AutoSize = True
+        Me.Label1.AutoSize = True
         ' Both labels in this group end at x 67 (26 + 41 and 24 + 43), and both combo boxes start
         ' at x 73. AutoSize can widen either label into that 6 px gap.
-        GetLabel1().Location = New System.Drawing.Point(26, 46)
-        GetLabel1().Name = ResourceLoader.ResolveString(1243290869)
-        GetLabel1().Size = New System.Drawing.Size(41, 13)
-        GetLabel1().TabIndex = 26
-        GetLabel1().Text = ResourceLoader.ResolveString(1243301952)
-        GetLabel1().TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label1.Location = New System.Drawing.Point(26, 46)
+        Me.Label1.Name = ResourceLoader.ResolveString(1243290869)
+        Me.Label1.Size = New System.Drawing.Size(41, 13)
+        Me.Label1.TabIndex = 26
+        Me.Label1.Text = ResourceLoader.ResolveString(1243301952)
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'DefaultBuyingComment
+        'cboDefaultBuyingComment
         '
-        GetDefaultBuyingComment().DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        GetDefaultBuyingComment().ItemHeight = 13
-        GetDefaultBuyingComment().Location = New System.Drawing.Point(73, 68)
-        GetDefaultBuyingComment().Name = ResourceLoader.ResolveString(1243302015)
-        GetDefaultBuyingComment().Size = New System.Drawing.Size(265, 21)
+        Me.cboDefaultBuyingComment.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboDefaultBuyingComment.ItemHeight = 13
+        Me.cboDefaultBuyingComment.Location = New System.Drawing.Point(73, 68)
+        Me.cboDefaultBuyingComment.Name = ResourceLoader.ResolveString(1243302015)
+        Me.cboDefaultBuyingComment.Size = New System.Drawing.Size(265, 21)
         ' Sorted keeps the items in alphabetical order, so an item's index follows its text rather
         ' than the order it was added. Code that stores or restores a choice by index gets a
-        ' different entry once items change. SelectionBox1 below behaves the same way.
-        GetDefaultBuyingComment().Sorted = True
-        GetDefaultBuyingComment().TabIndex = 2
+        ' different entry once items change. cboDefaultSellingComment below behaves the same way.
+        Me.cboDefaultBuyingComment.Sorted = True
+        Me.cboDefaultBuyingComment.TabIndex = 2
         '
-        'RandomFeedback
+        'chkRandomFeedback
         '
-        GetRandomFeedback().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetRandomFeedback().Location = New System.Drawing.Point(10, 19)
-        GetRandomFeedback().Name = ResourceLoader.ResolveString(1243301917)
-        GetRandomFeedback().Size = New System.Drawing.Size(224, 16)
-        GetRandomFeedback().TabIndex = 0
-        GetRandomFeedback().Text = ResourceLoader.ResolveString(1243301893)
+        Me.chkRandomFeedback.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.chkRandomFeedback.Location = New System.Drawing.Point(10, 19)
+        Me.chkRandomFeedback.Name = ResourceLoader.ResolveString(1243301917)
+        Me.chkRandomFeedback.Size = New System.Drawing.Size(224, 16)
+        Me.chkRandomFeedback.TabIndex = 0
+        Me.chkRandomFeedback.Text = ResourceLoader.ResolveString(1243301893)
         '
-        'SelectionBox1
+        'cboDefaultSellingComment
         '
-        GetSelectionBox1().DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        GetSelectionBox1().ItemHeight = 13
-        GetSelectionBox1().Location = New System.Drawing.Point(73, 41)
-        GetSelectionBox1().Name = ResourceLoader.ResolveString(1243302354)
-        GetSelectionBox1().Size = New System.Drawing.Size(265, 21)
-        GetSelectionBox1().Sorted = True
-        GetSelectionBox1().TabIndex = 1
+        Me.cboDefaultSellingComment.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboDefaultSellingComment.ItemHeight = 13
+        Me.cboDefaultSellingComment.Location = New System.Drawing.Point(73, 41)
+        Me.cboDefaultSellingComment.Name = ResourceLoader.ResolveString(1243302354)
+        Me.cboDefaultSellingComment.Size = New System.Drawing.Size(265, 21)
+        Me.cboDefaultSellingComment.Sorted = True
+        Me.cboDefaultSellingComment.TabIndex = 1
         '
-        'OptionsGroup10
+        'GroupBox7
         '
-        GetOptionsGroup10().Controls.Add(GetCaptionLabel9())
-        GetOptionsGroup10().Location = New System.Drawing.Point(4, 263)
-        GetOptionsGroup10().Name = ResourceLoader.ResolveString(1243302385)
-        GetOptionsGroup10().Size = New System.Drawing.Size(344, 65)
-        GetOptionsGroup10().TabIndex = 0
-        GetOptionsGroup10().TabStop = False
-        GetOptionsGroup10().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox7.Controls.Add(Me.lblDescriptioneBayAccounts)
+        Me.GroupBox7.Location = New System.Drawing.Point(4, 263)
+        Me.GroupBox7.Name = ResourceLoader.ResolveString(1243302385)
+        Me.GroupBox7.Size = New System.Drawing.Size(344, 65)
+        Me.GroupBox7.TabIndex = 0
+        Me.GroupBox7.TabStop = False
+        Me.GroupBox7.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'CaptionLabel9
+        'lblDescriptioneBayAccounts
         '
-        GetCaptionLabel9().Location = New System.Drawing.Point(8, 16)
-        GetCaptionLabel9().Name = ResourceLoader.ResolveString(1243302369)
-        GetCaptionLabel9().Size = New System.Drawing.Size(320, 45)
-        GetCaptionLabel9().TabIndex = 5
+        Me.lblDescriptioneBayAccounts.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptioneBayAccounts.Name = ResourceLoader.ResolveString(1243302369)
+        Me.lblDescriptioneBayAccounts.Size = New System.Drawing.Size(320, 45)
+        Me.lblDescriptioneBayAccounts.TabIndex = 5
         '
-        'OptionsGroup11
+        'GroupBox8
         '
-        GetOptionsGroup11().Controls.Add(GetTestAccount())
-        GetOptionsGroup11().Controls.Add(GetToggleCheckBox2())
-        GetOptionsGroup11().Controls.Add(GetActionButton7())
-        GetOptionsGroup11().Controls.Add(GetActionButton8())
-        GetOptionsGroup11().Controls.Add(GetActionButton9())
-        GetOptionsGroup11().Controls.Add(GetItemsList3())
-        GetOptionsGroup11().Location = New System.Drawing.Point(4, 2)
-        GetOptionsGroup11().Name = ResourceLoader.ResolveString(1243302274)
-        GetOptionsGroup11().Size = New System.Drawing.Size(344, 129)
-        GetOptionsGroup11().TabIndex = 1
-        GetOptionsGroup11().TabStop = False
-        GetOptionsGroup11().Text = ResourceLoader.ResolveString(1243298299)
+        Me.GroupBox8.Controls.Add(Me.cmdTestAccount)
+        Me.GroupBox8.Controls.Add(Me.chkAdultLogin)
+        Me.GroupBox8.Controls.Add(Me.cmdAccountAdd)
+        Me.GroupBox8.Controls.Add(Me.cmdAccountRemove)
+        Me.GroupBox8.Controls.Add(Me.cmdAccountModify)
+        Me.GroupBox8.Controls.Add(Me.lsteBayAccounts)
+        Me.GroupBox8.Location = New System.Drawing.Point(4, 2)
+        Me.GroupBox8.Name = ResourceLoader.ResolveString(1243302274)
+        Me.GroupBox8.Size = New System.Drawing.Size(344, 129)
+        Me.GroupBox8.TabIndex = 1
+        Me.GroupBox8.TabStop = False
+        Me.GroupBox8.Text = ResourceLoader.ResolveString(1243298299)
         '
-        'TestAccount
+        'cmdTestAccount
         '
-        GetTestAccount().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetTestAccount().Location = New System.Drawing.Point(272, 96)
-        GetTestAccount().Name = ResourceLoader.ResolveString(1243302322)
-        GetTestAccount().Size = New System.Drawing.Size(64, 24)
-        GetTestAccount().TabIndex = 5
-        ' TestAccount resolves the same text id as ActionButton1 and ActionButton4, so all three
-        ' always share one caption.
-        GetTestAccount().Text = ResourceLoader.ResolveString(1243300432)
+        Me.cmdTestAccount.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.cmdTestAccount.Location = New System.Drawing.Point(272, 96)
+        Me.cmdTestAccount.Name = ResourceLoader.ResolveString(1243302322)
+        Me.cmdTestAccount.Size = New System.Drawing.Size(64, 24)
+        Me.cmdTestAccount.TabIndex = 5
+        ' cmdTestAccount resolves the same text id as cmdTestTemplate and
+        ' cmdTestTemplateRequesting, so all three always share one caption.
+        Me.cmdTestAccount.Text = ResourceLoader.ResolveString(1243300432)
         '
-        'ToggleCheckBox2
+        'chkAdultLogin
         '
-        GetToggleCheckBox2().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetToggleCheckBox2().Location = New System.Drawing.Point(8, 104)
-        GetToggleCheckBox2().Name = ResourceLoader.ResolveString(1243302311)
-        GetToggleCheckBox2().Size = New System.Drawing.Size(255, 16)
-        GetToggleCheckBox2().TabIndex = 1
-        GetToggleCheckBox2().Text = ResourceLoader.ResolveString(1243302219)
+        Me.chkAdultLogin.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.chkAdultLogin.Location = New System.Drawing.Point(8, 104)
+        Me.chkAdultLogin.Name = ResourceLoader.ResolveString(1243302311)
+        Me.chkAdultLogin.Size = New System.Drawing.Size(255, 16)
+        Me.chkAdultLogin.TabIndex = 1
+        Me.chkAdultLogin.Text = ResourceLoader.ResolveString(1243302219)
         '
-        'ActionButton7
+        'cmdAccountAdd
         '
-        GetActionButton7().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetActionButton7().Location = New System.Drawing.Point(272, 16)
-        GetActionButton7().Name = ResourceLoader.ResolveString(1243302164)
-        GetActionButton7().Size = New System.Drawing.Size(64, 24)
-        GetActionButton7().TabIndex = 2
+        Me.cmdAccountAdd.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.cmdAccountAdd.Location = New System.Drawing.Point(272, 16)
+        Me.cmdAccountAdd.Name = ResourceLoader.ResolveString(1243302164)
+        Me.cmdAccountAdd.Size = New System.Drawing.Size(64, 24)
+        Me.cmdAccountAdd.TabIndex = 2
         ' These three buttons resolve the same text ids as the blacklist Add, Remove and Modify
         ' buttons, in that order. Renaming one pair's string renames both.
-        GetActionButton7().Text = ResourceLoader.ResolveString(1243290974)
+        Me.cmdAccountAdd.Text = ResourceLoader.ResolveString(1243290974)
         '
-        'ActionButton8
+        'cmdAccountRemove
         '
-        GetActionButton8().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetActionButton8().Location = New System.Drawing.Point(272, 42)
-        GetActionButton8().Name = ResourceLoader.ResolveString(1243302200)
-        GetActionButton8().Size = New System.Drawing.Size(64, 24)
-        GetActionButton8().TabIndex = 3
-        GetActionButton8().Text = ResourceLoader.ResolveString(1243291007)
+        Me.cmdAccountRemove.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.cmdAccountRemove.Location = New System.Drawing.Point(272, 42)
+        Me.cmdAccountRemove.Name = ResourceLoader.ResolveString(1243302200)
+        Me.cmdAccountRemove.Size = New System.Drawing.Size(64, 24)
+        Me.cmdAccountRemove.TabIndex = 3
+        Me.cmdAccountRemove.Text = ResourceLoader.ResolveString(1243291007)
         '
-        'ActionButton9
+        'cmdAccountModify
         '
-        GetActionButton9().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetActionButton9().Location = New System.Drawing.Point(272, 67)
-        GetActionButton9().Name = ResourceLoader.ResolveString(1243302191)
-        GetActionButton9().Size = New System.Drawing.Size(64, 24)
-        GetActionButton9().TabIndex = 4
-        GetActionButton9().Text = ResourceLoader.ResolveString(1243290899)
+        Me.cmdAccountModify.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.cmdAccountModify.Location = New System.Drawing.Point(272, 67)
+        Me.cmdAccountModify.Name = ResourceLoader.ResolveString(1243302191)
+        Me.cmdAccountModify.Size = New System.Drawing.Size(64, 24)
+        Me.cmdAccountModify.TabIndex = 4
+        Me.cmdAccountModify.Text = ResourceLoader.ResolveString(1243290899)
         '
-        'ItemsList3
+        'lsteBayAccounts
         '
-        GetItemsList3().Location = New System.Drawing.Point(8, 16)
-        GetItemsList3().Name = ResourceLoader.ResolveString(1243302614)
+        Me.lsteBayAccounts.Location = New System.Drawing.Point(8, 16)
+        Me.lsteBayAccounts.Name = ResourceLoader.ResolveString(1243302614)
         ' IntegralHeight keeps its default, so the list box may shrink below 82 px so that it
         ' shows only whole rows.
-        GetItemsList3().Size = New System.Drawing.Size(258, 82)
-        GetItemsList3().TabIndex = 0
+        Me.lsteBayAccounts.Size = New System.Drawing.Size(258, 82)
+        Me.lsteBayAccounts.TabIndex = 0
         '
-        'SettingsPage7
+        'TabPage14
         '
-        GetSettingsPage7().Controls.Add(GetOptionsGroup12())
-        GetSettingsPage7().Controls.Add(GetOptionsGroup13())
-        GetSettingsPage7().Location = New System.Drawing.Point(4, 25)
-        GetSettingsPage7().Name = ResourceLoader.ResolveString(1243302652)
-        GetSettingsPage7().Size = New System.Drawing.Size(352, 331)
-        GetSettingsPage7().TabIndex = 13
-        GetSettingsPage7().Text = ResourceLoader.ResolveString(1243302636)
-        GetSettingsPage7().UseVisualStyleBackColor = True
+        Me.TabPage14.Controls.Add(Me.GroupBox29)
+        Me.TabPage14.Controls.Add(Me.GroupBox26)
+        Me.TabPage14.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage14.Name = ResourceLoader.ResolveString(1243302652)
+        Me.TabPage14.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage14.TabIndex = 13
+        Me.TabPage14.Text = ResourceLoader.ResolveString(1243302636)
+        Me.TabPage14.UseVisualStyleBackColor = True
         '
-        'OptionsGroup12
+        'GroupBox29
         '
-        GetOptionsGroup12().Controls.Add(GetCaptionLabel10())
-        GetOptionsGroup12().Location = New System.Drawing.Point(4, 106)
-        GetOptionsGroup12().Name = ResourceLoader.ResolveString(1243302554)
-        GetOptionsGroup12().Size = New System.Drawing.Size(344, 222)
-        GetOptionsGroup12().TabIndex = 19
-        GetOptionsGroup12().TabStop = False
-        GetOptionsGroup12().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox29.Controls.Add(Me.lblDescriptionReplies)
+        Me.GroupBox29.Location = New System.Drawing.Point(4, 106)
+        Me.GroupBox29.Name = ResourceLoader.ResolveString(1243302554)
+        Me.GroupBox29.Size = New System.Drawing.Size(344, 222)
+        Me.GroupBox29.TabIndex = 19
+        Me.GroupBox29.TabStop = False
+        Me.GroupBox29.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'CaptionLabel10
+        'lblDescriptionReplies
         '
-        GetCaptionLabel10().Location = New System.Drawing.Point(8, 16)
-        GetCaptionLabel10().Name = ResourceLoader.ResolveString(1243302539)
-        GetCaptionLabel10().Size = New System.Drawing.Size(320, 202)
-        GetCaptionLabel10().TabIndex = 5
+        Me.lblDescriptionReplies.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptionReplies.Name = ResourceLoader.ResolveString(1243302539)
+        Me.lblDescriptionReplies.Size = New System.Drawing.Size(320, 202)
+        Me.lblDescriptionReplies.TabIndex = 5
         '
-        'OptionsGroup13
+        'GroupBox26
         '
-        GetOptionsGroup13().Controls.Add(GetFollowupIncludeTitle())
-        GetOptionsGroup13().Controls.Add(GetCaptionLabel11())
-        GetOptionsGroup13().Controls.Add(GetInputTextBox5())
-        GetOptionsGroup13().Location = New System.Drawing.Point(4, 1)
-        GetOptionsGroup13().Name = ResourceLoader.ResolveString(1243302583)
-        GetOptionsGroup13().Size = New System.Drawing.Size(344, 99)
-        GetOptionsGroup13().TabIndex = 18
-        GetOptionsGroup13().TabStop = False
-        GetOptionsGroup13().Text = ResourceLoader.ResolveString(1243302636)
+        Me.GroupBox26.Controls.Add(Me.chkFollowupIncludeTitle)
+        Me.GroupBox26.Controls.Add(Me.Label15)
+        Me.GroupBox26.Controls.Add(Me.txtFollowupPrefix)
+        Me.GroupBox26.Location = New System.Drawing.Point(4, 1)
+        Me.GroupBox26.Name = ResourceLoader.ResolveString(1243302583)
+        Me.GroupBox26.Size = New System.Drawing.Size(344, 99)
+        Me.GroupBox26.TabIndex = 18
+        Me.GroupBox26.TabStop = False
+        Me.GroupBox26.Text = ResourceLoader.ResolveString(1243302636)
         '
-        'FollowupIncludeTitle
+        'chkFollowupIncludeTitle
         '
-        GetFollowupIncludeTitle().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetFollowupIncludeTitle().Location = New System.Drawing.Point(16, 67)
-        GetFollowupIncludeTitle().Name = ResourceLoader.ResolveString(1243302488)
-        GetFollowupIncludeTitle().Size = New System.Drawing.Size(296, 16)
-        GetFollowupIncludeTitle().TabIndex = 26
-        GetFollowupIncludeTitle().Text = ResourceLoader.ResolveString(1243302470)
+        Me.chkFollowupIncludeTitle.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.chkFollowupIncludeTitle.Location = New System.Drawing.Point(16, 67)
+        Me.chkFollowupIncludeTitle.Name = ResourceLoader.ResolveString(1243302488)
+        Me.chkFollowupIncludeTitle.Size = New System.Drawing.Size(296, 16)
+        Me.chkFollowupIncludeTitle.TabIndex = 26
+        Me.chkFollowupIncludeTitle.Text = ResourceLoader.ResolveString(1243302470)
         '
-        'CaptionLabel11
+        'Label15
         '
-        GetCaptionLabel11().AutoSize = True
-        GetCaptionLabel11().Location = New System.Drawing.Point(16, 24)
-        GetCaptionLabel11().Name = ResourceLoader.ResolveString(1243302405)
-        GetCaptionLabel11().Size = New System.Drawing.Size(269, 13)
-        GetCaptionLabel11().TabIndex = 25
-        GetCaptionLabel11().Text = ResourceLoader.ResolveString(1243302451)
-        GetCaptionLabel11().TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Label15.AutoSize = True
+        Me.Label15.Location = New System.Drawing.Point(16, 24)
+        Me.Label15.Name = ResourceLoader.ResolveString(1243302405)
+        Me.Label15.Size = New System.Drawing.Size(269, 13)
+        Me.Label15.TabIndex = 25
+        Me.Label15.Text = ResourceLoader.ResolveString(1243302451)
+        Me.Label15.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
-        'InputTextBox5
+        'txtFollowupPrefix
         '
-        GetInputTextBox5().Location = New System.Drawing.Point(16, 40)
-        GetInputTextBox5().Name = ResourceLoader.ResolveString(1243302899)
-        GetInputTextBox5().Size = New System.Drawing.Size(312, 21)
-        GetInputTextBox5().TabIndex = 0
+        Me.txtFollowupPrefix.Location = New System.Drawing.Point(16, 40)
+        Me.txtFollowupPrefix.Name = ResourceLoader.ResolveString(1243302899)
+        Me.txtFollowupPrefix.Size = New System.Drawing.Size(312, 21)
+        Me.txtFollowupPrefix.TabIndex = 0
         '
-        'SettingsPage8
+        'TabPage15
         '
-        GetSettingsPage8().Controls.Add(GetOptionsGroup14())
-        GetSettingsPage8().Controls.Add(GetOptionsGroup15())
-        GetSettingsPage8().Location = New System.Drawing.Point(4, 25)
-        GetSettingsPage8().Name = ResourceLoader.ResolveString(1243302811)
-        GetSettingsPage8().Size = New System.Drawing.Size(352, 331)
-        GetSettingsPage8().TabIndex = 14
-        GetSettingsPage8().Text = ResourceLoader.ResolveString(1243302795)
-        GetSettingsPage8().UseVisualStyleBackColor = True
+        Me.TabPage15.Controls.Add(Me.GroupBox31)
+        Me.TabPage15.Controls.Add(Me.GroupBox30)
+        Me.TabPage15.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage15.Name = ResourceLoader.ResolveString(1243302811)
+        Me.TabPage15.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage15.TabIndex = 14
+        Me.TabPage15.Text = ResourceLoader.ResolveString(1243302795)
+        Me.TabPage15.UseVisualStyleBackColor = True
         '
-        'OptionsGroup14
+        'GroupBox31
         '
-        GetOptionsGroup14().Controls.Add(GetCaptionLabel12())
-        GetOptionsGroup14().Location = New System.Drawing.Point(4, 160)
-        GetOptionsGroup14().Name = ResourceLoader.ResolveString(1243302845)
-        GetOptionsGroup14().Size = New System.Drawing.Size(344, 168)
-        GetOptionsGroup14().TabIndex = 17
-        GetOptionsGroup14().TabStop = False
-        GetOptionsGroup14().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox31.Controls.Add(Me.lblDescriptionWithdrawals)
+        Me.GroupBox31.Location = New System.Drawing.Point(4, 160)
+        Me.GroupBox31.Name = ResourceLoader.ResolveString(1243302845)
+        Me.GroupBox31.Size = New System.Drawing.Size(344, 168)
+        Me.GroupBox31.TabIndex = 17
+        Me.GroupBox31.TabStop = False
+        Me.GroupBox31.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'CaptionLabel12
+        'lblDescriptionWithdrawals
         '
-        GetCaptionLabel12().Location = New System.Drawing.Point(8, 16)
-        GetCaptionLabel12().Name = ResourceLoader.ResolveString(1243302830)
-        GetCaptionLabel12().Size = New System.Drawing.Size(320, 132)
-        GetCaptionLabel12().TabIndex = 5
+        Me.lblDescriptionWithdrawals.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptionWithdrawals.Name = ResourceLoader.ResolveString(1243302830)
+        Me.lblDescriptionWithdrawals.Size = New System.Drawing.Size(320, 132)
+        Me.lblDescriptionWithdrawals.TabIndex = 5
         '
-        'OptionsGroup15
+        'GroupBox30
         '
-        GetOptionsGroup15().Controls.Add(GetToggleCheckBox3())
-        GetOptionsGroup15().Controls.Add(GetCaptionLabel13())
-        GetOptionsGroup15().Controls.Add(GetInputTextBox6())
-        GetOptionsGroup15().Location = New System.Drawing.Point(4, 2)
-        GetOptionsGroup15().Name = ResourceLoader.ResolveString(1243302734)
-        GetOptionsGroup15().Size = New System.Drawing.Size(344, 150)
-        GetOptionsGroup15().TabIndex = 16
-        GetOptionsGroup15().TabStop = False
-        GetOptionsGroup15().Text = ResourceLoader.ResolveString(1243302795)
+        Me.GroupBox30.Controls.Add(Me.chkAutoMutualWithdrawal)
+        Me.GroupBox30.Controls.Add(Me.Label18)
+        Me.GroupBox30.Controls.Add(Me.txtAutoMutualWithdrawalMessage)
+        Me.GroupBox30.Location = New System.Drawing.Point(4, 2)
+        Me.GroupBox30.Name = ResourceLoader.ResolveString(1243302734)
+        Me.GroupBox30.Size = New System.Drawing.Size(344, 150)
+        Me.GroupBox30.TabIndex = 16
+        Me.GroupBox30.TabStop = False
+        Me.GroupBox30.Text = ResourceLoader.ResolveString(1243302795)
         '
-        'ToggleCheckBox3
+        'chkAutoMutualWithdrawal
         '
-        GetToggleCheckBox3().FlatStyle = System.Windows.Forms.FlatStyle.System
-        GetToggleCheckBox3().Location = New System.Drawing.Point(8, 24)
-        GetToggleCheckBox3().Name = ResourceLoader.ResolveString(1243302783)
-        GetToggleCheckBox3().Size = New System.Drawing.Size(296, 16)
-        GetToggleCheckBox3().TabIndex = 0
-        GetToggleCheckBox3().Text = ResourceLoader.ResolveString(1243302685)
+        Me.chkAutoMutualWithdrawal.FlatStyle = System.Windows.Forms.FlatStyle.System
+        Me.chkAutoMutualWithdrawal.Location = New System.Drawing.Point(8, 24)
+        Me.chkAutoMutualWithdrawal.Name = ResourceLoader.ResolveString(1243302783)
+        Me.chkAutoMutualWithdrawal.Size = New System.Drawing.Size(296, 16)
+        Me.chkAutoMutualWithdrawal.TabIndex = 0
+        Me.chkAutoMutualWithdrawal.Text = ResourceLoader.ResolveString(1243302685)
         '
-        'CaptionLabel13
+        'Label18
         '
-        GetCaptionLabel13().Location = New System.Drawing.Point(8, 54)
-        GetCaptionLabel13().Name = ResourceLoader.ResolveString(1243303131)
-        GetCaptionLabel13().Size = New System.Drawing.Size(72, 16)
-        GetCaptionLabel13().TabIndex = 23
-        GetCaptionLabel13().Text = ResourceLoader.ResolveString(1243303113)
-        GetCaptionLabel13().TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Label18.Location = New System.Drawing.Point(8, 54)
+        Me.Label18.Name = ResourceLoader.ResolveString(1243303131)
+        Me.Label18.Size = New System.Drawing.Size(72, 16)
+        Me.Label18.TabIndex = 23
+        Me.Label18.Text = ResourceLoader.ResolveString(1243303113)
+        Me.Label18.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
-        'InputTextBox6
+        'txtAutoMutualWithdrawalMessage
         '
-        GetInputTextBox6().Location = New System.Drawing.Point(32, 72)
+        Me.txtAutoMutualWithdrawalMessage.Location = New System.Drawing.Point(32, 72)
         ' MaxLength stops typing and pasting at 200 characters. Text assigned from code is not
         ' limited by it, so a longer stored value still loads in full.
-        GetInputTextBox6().MaxLength = 200
-        GetInputTextBox6().Multiline = True
-        GetInputTextBox6().Name = ResourceLoader.ResolveString(1243303160)
-        GetInputTextBox6().Size = New System.Drawing.Size(280, 64)
-        GetInputTextBox6().TabIndex = 1
+        Me.txtAutoMutualWithdrawalMessage.MaxLength = 200
+        Me.txtAutoMutualWithdrawalMessage.Multiline = True
+        Me.txtAutoMutualWithdrawalMessage.Name = ResourceLoader.ResolveString(1243303160)
+        Me.txtAutoMutualWithdrawalMessage.Size = New System.Drawing.Size(280, 64)
+        Me.txtAutoMutualWithdrawalMessage.TabIndex = 1
         '
-        'SettingsPage9
+        'TabPage16
         '
-        GetSettingsPage9().Controls.Add(GetOptionsGroup16())
-        GetSettingsPage9().Controls.Add(GetOptionsGroup17())
-        GetSettingsPage9().Location = New System.Drawing.Point(4, 25)
-        GetSettingsPage9().Name = ResourceLoader.ResolveString(1243303069)
-        GetSettingsPage9().Size = New System.Drawing.Size(352, 331)
-        GetSettingsPage9().TabIndex = 15
-        GetSettingsPage9().Text = ResourceLoader.ResolveString(1243303053)
-        GetSettingsPage9().UseVisualStyleBackColor = True
+        Me.TabPage16.Controls.Add(Me.GroupBox32)
+        Me.TabPage16.Controls.Add(Me.GroupBox33)
+        Me.TabPage16.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage16.Name = ResourceLoader.ResolveString(1243303069)
+        Me.TabPage16.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage16.TabIndex = 15
+        Me.TabPage16.Text = ResourceLoader.ResolveString(1243303053)
+        Me.TabPage16.UseVisualStyleBackColor = True
         '
-        'OptionsGroup16
+        'GroupBox32
         '
-        GetOptionsGroup16().Controls.Add(GetCaptionLabel14())
-        GetOptionsGroup16().Controls.Add(GetActionButton10())
-        GetOptionsGroup16().Location = New System.Drawing.Point(4, 2)
-        GetOptionsGroup16().Name = ResourceLoader.ResolveString(1243303100)
-        GetOptionsGroup16().Size = New System.Drawing.Size(344, 86)
-        GetOptionsGroup16().TabIndex = 17
-        GetOptionsGroup16().TabStop = False
-        GetOptionsGroup16().Text = ResourceLoader.ResolveString(1243303053)
+        Me.GroupBox32.Controls.Add(Me.Label21)
+        Me.GroupBox32.Controls.Add(Me.cmdConnected)
+        Me.GroupBox32.Location = New System.Drawing.Point(4, 2)
+        Me.GroupBox32.Name = ResourceLoader.ResolveString(1243303100)
+        Me.GroupBox32.Size = New System.Drawing.Size(344, 86)
+        Me.GroupBox32.TabIndex = 17
+        Me.GroupBox32.TabStop = False
+        Me.GroupBox32.Text = ResourceLoader.ResolveString(1243303053)
         '
-        'CaptionLabel14
+        'Label21
         '
-        GetCaptionLabel14().AutoSize = True
+        Me.Label21.AutoSize = True
         ' This label sets its own font name and charset 0 instead of inheriting Me.Font, so a
         ' change to the form font leaves it unchanged.
-        GetCaptionLabel14().Font = New System.Drawing.Font(ResourceLoader.ResolveString(1243292080), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label21.Font = New System.Drawing.Font(ResourceLoader.ResolveString(1243292080), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         ' ControlText follows the system color scheme rather than a fixed color.
-        GetCaptionLabel14().ForeColor = System.Drawing.SystemColors.ControlText
-        GetCaptionLabel14().Location = New System.Drawing.Point(16, 24)
-        GetCaptionLabel14().Name = ResourceLoader.ResolveString(1243303085)
-        GetCaptionLabel14().Size = New System.Drawing.Size(44, 13)
-        GetCaptionLabel14().TabIndex = 15
-        ' This label resolves the same text id as SettingsPage4's tab and its OptionsGroup6
+        Me.Label21.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label21.Location = New System.Drawing.Point(16, 24)
+        Me.Label21.Name = ResourceLoader.ResolveString(1243303085)
+        Me.Label21.Size = New System.Drawing.Size(44, 13)
+        Me.Label21.TabIndex = 15
+        ' This label resolves the same text id as TabPage1's tab and its GroupBox1
         ' heading.
-        GetCaptionLabel14().Text = ResourceLoader.ResolveString(1243301459)
+        Me.Label21.Text = ResourceLoader.ResolveString(1243301459)
         '
-        'ActionButton10
+        'cmdConnected
         '
-        GetActionButton10().Location = New System.Drawing.Point(16, 42)
-        GetActionButton10().Name = ResourceLoader.ResolveString(1243303003)
-        GetActionButton10().Size = New System.Drawing.Size(112, 24)
-        GetActionButton10().TabIndex = 0
-        GetActionButton10().Text = ResourceLoader.ResolveString(1243302990)
+        Me.cmdConnected.Location = New System.Drawing.Point(16, 42)
+        Me.cmdConnected.Name = ResourceLoader.ResolveString(1243303003)
+        Me.cmdConnected.Size = New System.Drawing.Size(112, 24)
+        Me.cmdConnected.TabIndex = 0
+        Me.cmdConnected.Text = ResourceLoader.ResolveString(1243302990)
         '
-        'OptionsGroup17
+        'GroupBox33
         '
-        GetOptionsGroup17().Controls.Add(GetCaptionLabel15())
-        GetOptionsGroup17().Location = New System.Drawing.Point(4, 96)
-        GetOptionsGroup17().Name = ResourceLoader.ResolveString(1243303028)
-        GetOptionsGroup17().Size = New System.Drawing.Size(344, 232)
-        GetOptionsGroup17().TabIndex = 16
-        GetOptionsGroup17().TabStop = False
-        GetOptionsGroup17().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox33.Controls.Add(Me.lblDescriptionInternet)
+        Me.GroupBox33.Location = New System.Drawing.Point(4, 96)
+        Me.GroupBox33.Name = ResourceLoader.ResolveString(1243303028)
+        Me.GroupBox33.Size = New System.Drawing.Size(344, 232)
+        Me.GroupBox33.TabIndex = 16
+        Me.GroupBox33.TabStop = False
+        Me.GroupBox33.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'CaptionLabel15
+        'lblDescriptionInternet
         '
-        GetCaptionLabel15().Location = New System.Drawing.Point(8, 16)
-        GetCaptionLabel15().Name = ResourceLoader.ResolveString(1243303013)
-        GetCaptionLabel15().Size = New System.Drawing.Size(320, 200)
-        GetCaptionLabel15().TabIndex = 5
+        Me.lblDescriptionInternet.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptionInternet.Name = ResourceLoader.ResolveString(1243303013)
+        Me.lblDescriptionInternet.Size = New System.Drawing.Size(320, 200)
+        Me.lblDescriptionInternet.TabIndex = 5
         '
-        'SettingsTabs
+        'Pane
         '
-        GetSettingsTabs().Appearance = System.Windows.Forms.TabAppearance.Buttons
+        Me.Pane.Appearance = System.Windows.Forms.TabAppearance.Buttons
         ' A TabControl shows its pages in the order they are added here, not by their TabIndex
-        ' values. SettingsPage9 is the first page and TabPage5 the last, so SelectedIndex 0 below
-        ' opens SettingsPage9. Reordering these Add calls changes which page every index refers
+        ' values. TabPage16 is the first page and TabPage5 the last, so SelectedIndex 0 below
+        ' opens TabPage16. Reordering these Add calls changes which page every index refers
         ' to.
-        GetSettingsTabs().Controls.Add(GetSettingsPage9())
-        GetSettingsTabs().Controls.Add(GetSettingsPage8())
-        GetSettingsTabs().Controls.Add(GetSettingsPage7())
-        GetSettingsTabs().Controls.Add(GetSettingsPage6())
-        GetSettingsTabs().Controls.Add(GetSettingsPage5())
-        GetSettingsTabs().Controls.Add(GetSettingsPage4())
-        GetSettingsTabs().Controls.Add(GetSettingsPage3())
-        GetSettingsTabs().Controls.Add(GetSettingsPage2())
-        GetSettingsTabs().Controls.Add(GetSettingsPage1())
-        GetSettingsTabs().Controls.Add(GetTemplatesPage())
-        GetSettingsTabs().Controls.Add(GetTabPage13())
-        GetSettingsTabs().Controls.Add(GetTabPage11())
-        GetSettingsTabs().Controls.Add(GetTabPage3())
-        GetSettingsTabs().Controls.Add(GetTabPage9())
-        GetSettingsTabs().Controls.Add(GetTabPage5())
+        Me.Pane.Controls.Add(Me.TabPage16)
+        Me.Pane.Controls.Add(Me.TabPage15)
+        Me.Pane.Controls.Add(Me.TabPage14)
+        Me.Pane.Controls.Add(Me.TabPage4)
+        Me.Pane.Controls.Add(Me.TabPage12)
+        Me.Pane.Controls.Add(Me.TabPage1)
+        Me.Pane.Controls.Add(Me.TabPage10)
+        Me.Pane.Controls.Add(Me.TabPage2)
+        Me.Pane.Controls.Add(Me.TabPage8)
+        Me.Pane.Controls.Add(Me.TabPage7)
+        Me.Pane.Controls.Add(Me.TabPage13)
+        Me.Pane.Controls.Add(Me.TabPage11)
+        Me.Pane.Controls.Add(Me.TabPage3)
+        Me.Pane.Controls.Add(Me.TabPage9)
+        Me.Pane.Controls.Add(Me.TabPage5)
         ' With button appearance the header row is 21 px high. Pages start at y 25, which is 21
         ' plus a 4 px border. Inside the 360 x 360 control a page is 360 - 4 - 4 = 352 wide and
         ' 360 - 25 - 4 = 331 high, which matches the size given to every page.
-        GetSettingsTabs().ItemSize = New System.Drawing.Size(20, 21)
-        GetSettingsTabs().Location = New System.Drawing.Point(152, 0)
-        GetSettingsTabs().Name = ResourceLoader.ResolveString(1243302914)
-        GetSettingsTabs().SelectedIndex = 0
-        GetSettingsTabs().Size = New System.Drawing.Size(360, 360)
-        GetSettingsTabs().TabIndex = 1
+        Me.Pane.ItemSize = New System.Drawing.Size(20, 21)
+        Me.Pane.Location = New System.Drawing.Point(152, 0)
+        Me.Pane.Name = ResourceLoader.ResolveString(1243302914)
+        Me.Pane.SelectedIndex = 0
+        Me.Pane.Size = New System.Drawing.Size(360, 360)
+        Me.Pane.TabIndex = 1
         ' With TabStop off, the Tab key skips the page headers. Focus moves from the tree (0) to
         ' the page contents (1), then OK (2), Cancel (3) and Apply (4).
-        GetSettingsTabs().TabStop = False
+        Me.Pane.TabStop = False
         '
         'TabPage5
         '
-        GetTabPage5().Controls.Add(GetGroupBox10())
-        GetTabPage5().Controls.Add(GetRegionalDescriptionGroup())
-        GetTabPage5().Location = New System.Drawing.Point(4, 25)
-        GetTabPage5().Name = ResourceLoader.ResolveString(1243302973)
-        GetTabPage5().Size = New System.Drawing.Size(352, 331)
-        GetTabPage5().TabIndex = 17
-        GetTabPage5().Text = ResourceLoader.ResolveString(1243302956)
-        GetTabPage5().UseVisualStyleBackColor = True
+        Me.TabPage5.Controls.Add(Me.GroupBox10)
+        Me.TabPage5.Controls.Add(Me.GroupBox11)
+        Me.TabPage5.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage5.Name = ResourceLoader.ResolveString(1243302973)
+        Me.TabPage5.Size = New System.Drawing.Size(352, 331)
+        Me.TabPage5.TabIndex = 17
+        Me.TabPage5.Text = ResourceLoader.ResolveString(1243302956)
+        Me.TabPage5.UseVisualStyleBackColor = True
         '
         'GroupBox10
         '
-        GetGroupBox10().Controls.Add(GetLabel5())
-        GetGroupBox10().Controls.Add(GetRegionName())
-        GetGroupBox10().Location = New System.Drawing.Point(4, 2)
-        GetGroupBox10().Name = ResourceLoader.ResolveString(1243303387)
-        GetGroupBox10().Size = New System.Drawing.Size(344, 78)
-        GetGroupBox10().TabIndex = 25
-        GetGroupBox10().TabStop = False
-        GetGroupBox10().Text = ResourceLoader.ResolveString(1243302956)
+        Me.GroupBox10.Controls.Add(Me.Label5)
+        Me.GroupBox10.Controls.Add(Me.cboRegionName)
+        Me.GroupBox10.Location = New System.Drawing.Point(4, 2)
+        Me.GroupBox10.Name = ResourceLoader.ResolveString(1243303387)
+        Me.GroupBox10.Size = New System.Drawing.Size(344, 78)
+        Me.GroupBox10.TabIndex = 25
+        Me.GroupBox10.TabStop = False
+        Me.GroupBox10.Text = ResourceLoader.ResolveString(1243302956)
         '
         'Label5
         '
-        GetLabel5().AutoSize = True
-        GetLabel5().Location = New System.Drawing.Point(16, 24)
-        GetLabel5().Name = ResourceLoader.ResolveString(1243303372)
-        GetLabel5().Size = New System.Drawing.Size(85, 13)
-        GetLabel5().TabIndex = 13
-        GetLabel5().Text = ResourceLoader.ResolveString(1243303417)
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(16, 24)
+        Me.Label5.Name = ResourceLoader.ResolveString(1243303372)
+        Me.Label5.Size = New System.Drawing.Size(85, 13)
+        Me.Label5.TabIndex = 13
+        Me.Label5.Text = ResourceLoader.ResolveString(1243303417)
         '
-        'RegionName
+        'cboRegionName
         '
-        GetRegionName().DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        GetRegionName().ItemHeight = 13
-        GetRegionName().Location = New System.Drawing.Point(16, 40)
-        GetRegionName().Name = ResourceLoader.ResolveString(1243303405)
-        GetRegionName().Size = New System.Drawing.Size(200, 21)
-        GetRegionName().TabIndex = 0
+        Me.cboRegionName.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboRegionName.ItemHeight = 13
+        Me.cboRegionName.Location = New System.Drawing.Point(16, 40)
+        Me.cboRegionName.Name = ResourceLoader.ResolveString(1243303405)
+        Me.cboRegionName.Size = New System.Drawing.Size(200, 21)
+        Me.cboRegionName.TabIndex = 0
         '
-        'RegionalDescriptionGroup
+        'GroupBox11
         '
-        GetRegionalDescriptionGroup().Controls.Add(GetDescriptionRegional())
-        GetRegionalDescriptionGroup().Location = New System.Drawing.Point(4, 88)
-        GetRegionalDescriptionGroup().Name = ResourceLoader.ResolveString(1243303313)
-        GetRegionalDescriptionGroup().Size = New System.Drawing.Size(344, 240)
-        GetRegionalDescriptionGroup().TabIndex = 24
-        GetRegionalDescriptionGroup().TabStop = False
-        GetRegionalDescriptionGroup().Text = ResourceLoader.ResolveString(1243283604)
+        Me.GroupBox11.Controls.Add(Me.lblDescriptionRegional)
+        Me.GroupBox11.Location = New System.Drawing.Point(4, 88)
+        Me.GroupBox11.Name = ResourceLoader.ResolveString(1243303313)
+        Me.GroupBox11.Size = New System.Drawing.Size(344, 240)
+        Me.GroupBox11.TabIndex = 24
+        Me.GroupBox11.TabStop = False
+        Me.GroupBox11.Text = ResourceLoader.ResolveString(1243283604)
         '
-        'DescriptionRegional
+        'lblDescriptionRegional
         '
-        GetDescriptionRegional().Location = New System.Drawing.Point(8, 16)
-        GetDescriptionRegional().Name = ResourceLoader.ResolveString(1243303298)
-        GetDescriptionRegional().Size = New System.Drawing.Size(320, 120)
-        GetDescriptionRegional().TabIndex = 5
+        Me.lblDescriptionRegional.Location = New System.Drawing.Point(8, 16)
+        Me.lblDescriptionRegional.Name = ResourceLoader.ResolveString(1243303298)
+        Me.lblDescriptionRegional.Size = New System.Drawing.Size(320, 120)
+        Me.lblDescriptionRegional.TabIndex = 5
         '
         'frmSettings
         '
@@ -1526,17 +1524,17 @@ Partial Public Class frmSettings
         ' The client width of 512 is the tab control's x of 152 plus its width of 360. The 384 px
         ' height leaves 8 px below the tree and buttons, which end at 376.
         Me.ClientSize = New System.Drawing.Size(512, 384)
-        ' Controls added earlier sit above later ones in z-order. CmdApply and HideLabel are
-        ' therefore drawn over SettingsTabs, while Cancel, OK and the tree lie beneath it.
+        ' Controls added earlier sit above later ones in z-order. cmdApply and lblHide are
+        ' therefore drawn over Pane, while Cancel, OK and the tree lie beneath it.
         ' Changing the Add order changes which control is on top where bounds overlap.
-        Me.Controls.Add(GetCmdApply())
-        Me.Controls.Add(GetHideLabel())
-        Me.Controls.Add(GetSettingsTabs())
-        Me.Controls.Add(GetCancelButton())
-        Me.Controls.Add(GetOkButton())
-        Me.Controls.Add(GetTreeOptions())
-        ' Controls that set no font of their own inherit this one. EmailPassword and
-        ' CaptionLabel14 set their own fonts, so a change here does not reach those two.
+        Me.Controls.Add(Me.cmdApply)
+        Me.Controls.Add(Me.lblHide)
+        Me.Controls.Add(Me.Pane)
+        Me.Controls.Add(Me.cmdCancel)
+        Me.Controls.Add(Me.cmdOK)
+        Me.Controls.Add(Me.treeOptions)
+        ' Controls that set no font of their own inherit this one. txtEmailPassword and
+        ' Label21 set their own fonts, so a change here does not reach those two.
         Me.Font = New System.Drawing.Font(ResourceLoader.ResolveString(1243284707), 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -1548,69 +1546,69 @@ Partial Public Class frmSettings
         Me.Text = ResourceLoader.ResolveString(1243292529)
         ' ResumeLayout(False) lifts the suspension without forcing a layout pass. The form's own
         ' Me.ResumeLayout(False) comes last, after every child container has been resumed.
-        GetTabPage9().ResumeLayout(False)
-        GetGroupBox18().ResumeLayout(False)
-        GetGroupBox19().ResumeLayout(False)
+        Me.TabPage9.ResumeLayout(False)
+        Me.GroupBox18.ResumeLayout(False)
+        Me.GroupBox19.ResumeLayout(False)
         ' PerformLayout follows only for containers whose children size themselves, such as
         ' AutoSize labels, text boxes whose height follows the font, and combo boxes. This lets
         ' those children be measured before the form first paints. A container that gains such a
         ' child needs the same call.
-        GetGroupBox19().PerformLayout()
-        GetTabPage3().ResumeLayout(False)
-        GetGroupBox5().ResumeLayout(False)
-        GetGroupBox6().ResumeLayout(False)
-        GetGroupBox6().PerformLayout()
-        GetTabPage11().ResumeLayout(False)
-        GetGroupBox22().ResumeLayout(False)
-        GetGroupBox23().ResumeLayout(False)
-        GetGroupBox23().PerformLayout()
-        GetTabPage13().ResumeLayout(False)
-        GetGroupBox27().ResumeLayout(False)
-        GetGroupBox28().ResumeLayout(False)
-        GetTemplatesPage().ResumeLayout(False)
-        GetGroupBox14().ResumeLayout(False)
-        GetGroupBox15().ResumeLayout(False)
-        GetGroupBox15().PerformLayout()
-        GetSettingsPage1().ResumeLayout(False)
-        GetOptionsGroup18().ResumeLayout(False)
-        GetOptionsGroup19().ResumeLayout(False)
-        GetOptionsGroup19().PerformLayout()
-        GetSettingsPage2().ResumeLayout(False)
-        GetOptionsGroup1().ResumeLayout(False)
-        GetOptionsGroup2().ResumeLayout(False)
-        GetSettingsPage3().ResumeLayout(False)
-        GetOptionsGroup3().ResumeLayout(False)
-        GetOptionsGroup4().ResumeLayout(False)
-        GetOptionsGroup4().PerformLayout()
-        GetSettingsPage4().ResumeLayout(False)
-        GetOptionsGroup5().ResumeLayout(False)
-        GetOptionsGroup6().ResumeLayout(False)
-        GetSettingsPage5().ResumeLayout(False)
-        GetOptionsGroup7().ResumeLayout(False)
-        GetOptionsGroup8().ResumeLayout(False)
-        GetOptionsGroup8().PerformLayout()
-        GetSettingsPage6().ResumeLayout(False)
-        GetOptionsGroup9().ResumeLayout(False)
-        GetOptionsGroup9().PerformLayout()
-        GetOptionsGroup10().ResumeLayout(False)
-        GetOptionsGroup11().ResumeLayout(False)
-        GetSettingsPage7().ResumeLayout(False)
-        GetOptionsGroup12().ResumeLayout(False)
-        GetOptionsGroup13().ResumeLayout(False)
-        GetOptionsGroup13().PerformLayout()
-        GetSettingsPage8().ResumeLayout(False)
-        GetOptionsGroup14().ResumeLayout(False)
-        GetOptionsGroup15().ResumeLayout(False)
-        GetOptionsGroup15().PerformLayout()
-        GetSettingsPage9().ResumeLayout(False)
-        GetOptionsGroup16().ResumeLayout(False)
-        GetOptionsGroup16().PerformLayout()
-        GetOptionsGroup17().ResumeLayout(False)
-        GetSettingsTabs().ResumeLayout(False)
-        GetTabPage5().ResumeLayout(False)
-        GetGroupBox10().ResumeLayout(False)
-        GetGroupBox10().PerformLayout()
-        GetRegionalDescriptionGroup().ResumeLayout(False)
+        Me.GroupBox19.PerformLayout()
+        Me.TabPage3.ResumeLayout(False)
+        Me.GroupBox5.ResumeLayout(False)
+        Me.GroupBox6.ResumeLayout(False)
+        Me.GroupBox6.PerformLayout()
+        Me.TabPage11.ResumeLayout(False)
+        Me.GroupBox22.ResumeLayout(False)
+        Me.GroupBox23.ResumeLayout(False)
+        Me.GroupBox23.PerformLayout()
+        Me.TabPage13.ResumeLayout(False)
+        Me.GroupBox27.ResumeLayout(False)
+        Me.GroupBox28.ResumeLayout(False)
+        Me.TabPage7.ResumeLayout(False)
+        Me.GroupBox14.ResumeLayout(False)
+        Me.GroupBox15.ResumeLayout(False)
+        Me.GroupBox15.PerformLayout()
+        Me.TabPage8.ResumeLayout(False)
+        Me.GroupBox36.ResumeLayout(False)
+        Me.GroupBox34.ResumeLayout(False)
+        Me.GroupBox34.PerformLayout()
+        Me.TabPage2.ResumeLayout(False)
+        Me.GroupBox3.ResumeLayout(False)
+        Me.GroupBox4.ResumeLayout(False)
+        Me.TabPage10.ResumeLayout(False)
+        Me.GroupBox20.ResumeLayout(False)
+        Me.GroupBox21.ResumeLayout(False)
+        Me.GroupBox21.PerformLayout()
+        Me.TabPage1.ResumeLayout(False)
+        Me.GroupBox2.ResumeLayout(False)
+        Me.GroupBox1.ResumeLayout(False)
+        Me.TabPage12.ResumeLayout(False)
+        Me.GroupBox24.ResumeLayout(False)
+        Me.GroupBox25.ResumeLayout(False)
+        Me.GroupBox25.PerformLayout()
+        Me.TabPage4.ResumeLayout(False)
+        Me.GroupBox9.ResumeLayout(False)
+        Me.GroupBox9.PerformLayout()
+        Me.GroupBox7.ResumeLayout(False)
+        Me.GroupBox8.ResumeLayout(False)
+        Me.TabPage14.ResumeLayout(False)
+        Me.GroupBox29.ResumeLayout(False)
+        Me.GroupBox26.ResumeLayout(False)
+        Me.GroupBox26.PerformLayout()
+        Me.TabPage15.ResumeLayout(False)
+        Me.GroupBox31.ResumeLayout(False)
+        Me.GroupBox30.ResumeLayout(False)
+        Me.GroupBox30.PerformLayout()
+        Me.TabPage16.ResumeLayout(False)
+        Me.GroupBox32.ResumeLayout(False)
+        Me.GroupBox32.PerformLayout()
+        Me.GroupBox33.ResumeLayout(False)
+        Me.Pane.ResumeLayout(False)
+        Me.TabPage5.ResumeLayout(False)
+        Me.GroupBox10.ResumeLayout(False)
+        Me.GroupBox10.PerformLayout()
+        Me.GroupBox11.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub

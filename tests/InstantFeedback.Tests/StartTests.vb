@@ -32,8 +32,8 @@ Public Class StartTests
                    Dim settings As frmSettings = Ui.OpenForm(Of frmSettings)()
                    Dim onScreen = settings.Controls.OfType(Of TabControl).ToList()
                    Assert.Single(onScreen)
-                   Assert.Same(onScreen(0), settings.GetSettingsTabs())
-                   Assert.Equal(15, settings.GetSettingsTabs().TabPages.Count)
+                   Assert.Same(onScreen(0), settings.Pane)
+                   Assert.Equal(15, settings.Pane.TabPages.Count)
                End Sub)
     End Sub
 End Class
