@@ -1,6 +1,8 @@
 Partial Public Class frmSettings
     Inherits System.Windows.Forms.Form
 
+#Region "Fields"
+
     ''' <summary>
     ''' Public field with no initializer, so it is Nothing unless a caller sets it after New and
     ''' before the form is shown.
@@ -182,6 +184,8 @@ Partial Public Class frmSettings
     ''' </summary>
     Friend WithEvents FileDialog As System.Windows.Forms.OpenFileDialog
 
+#End Region
+
     ''' <summary>
     ''' The controls declared above stay Nothing until InitializeControls runs, so nothing may touch
     ''' them before this call, including field initializers. Assigning a WithEvents field there also
@@ -189,5 +193,10 @@ Partial Public Class frmSettings
     ''' </summary>
     Public Sub New()
         InitializeControls()
+    End Sub
+
+    Private Sub frmSettings_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Lets a later search open the settings window again.
+        AppResources.SettingsOpen = False
     End Sub
 End Class
