@@ -2,12 +2,12 @@ Imports System.IO
 
 ''' <summary>
 ''' The program's data, read at start from the XML files beside the program, each with its schema
-''' inline: Settings.xml (Data), SmtpServer.xml (cms), Emails.xml (emails) and Comments.xml
+''' inline: Settings.xml (Data), SmtpServer.xml (SmtpServer), Emails.xml (emails) and Comments.xml
 ''' (gdsComments and gavarTags).
 ''' </summary>
 Module AppConfig
     Public Data As DataSet
-    Public cms As DataSet
+    Public SmtpServer As DataSet
     Public emails As DataSet
     Public gdsComments As DataSet
     ''' <summary>
@@ -30,7 +30,7 @@ Module AppConfig
 
     Public Sub Load()
         Data = ReadData("Settings.xml")
-        cms = ReadData("SmtpServer.xml")
+        SmtpServer = ReadData("SmtpServer.xml")
         emails = ReadData("Emails.xml")
         gdsComments = ReadData("Comments.xml")
 

@@ -67,7 +67,7 @@ Module AppResources
         End Sub
     End Class
 
-    Public Class gg
+    Public Class Encryption
         ''' <summary>
         ''' The plain text of a value stored as Base64 of ProtectedData.Protect for the current
         ''' user; an empty value gives an empty string.

@@ -8,10 +8,10 @@ Module MailSender
 
                 Dim fromEmail As String
 
-                If Not (AppConfig.cms.Tables("tblSmtpServer").Rows(0)("FullName") = String.Empty) Then
-                    fromEmail = AppConfig.cms.Tables("tblSmtpServer").Rows(0)("FullName") & "<" & AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Username") & ">"
+                If Not (AppConfig.SmtpServer.Tables("tblSmtpServer").Rows(0)("FullName") = String.Empty) Then
+                    fromEmail = AppConfig.SmtpServer.Tables("tblSmtpServer").Rows(0)("FullName") & "<" & AppConfig.SmtpServer.Tables("tblSmtpServer").Rows(0)("Username") & ">"
                 Else
-                    fromEmail = AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Username")
+                    fromEmail = AppConfig.SmtpServer.Tables("tblSmtpServer").Rows(0)("Username")
                 End If
 
                 message.From = New MailAddress(fromEmail)
@@ -23,16 +23,16 @@ Module MailSender
 
                 Using smtp As New SmtpClient()
 
-                    smtp.Host = AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Host")
-                    smtp.Port = AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Port")
+                    smtp.Host = AppConfig.SmtpServer.Tables("tblSmtpServer").Rows(0)("Host")
+                    smtp.Port = AppConfig.SmtpServer.Tables("tblSmtpServer").Rows(0)("Port")
 
-                    If Not (AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Username") = String.Empty) Then
-                        Dim cred As New Net.NetworkCredential(AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Username"), AppResources.gg.DecryptString(AppConfig.cms.Tables("tblSmtpServer").Rows(0)("Password")))
+                    If Not (AppConfig.SmtpServer.Tables("tblSmtpServer").Rows(0)("Username") = String.Empty) Then
+                        Dim cred As New Net.NetworkCredential(AppConfig.SmtpServer.Tables("tblSmtpServer").Rows(0)("Username"), AppResources.Encryption.DecryptString(AppConfig.SmtpServer.Tables("tblSmtpServer").Rows(0)("Password")))
                         smtp.UseDefaultCredentials = False
                         smtp.Credentials = cred
                     End If
 
-                    If AppConfig.cms.Tables("tblSmtpServer").Rows(0)("SSL") = True Then
+                    If AppConfig.SmtpServer.Tables("tblSmtpServer").Rows(0)("SSL") = True Then
                         smtp.EnableSsl = True
                     End If
 

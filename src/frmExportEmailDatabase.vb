@@ -74,7 +74,7 @@ Public Class frmExportEmailDatabase
             ' The writer is closed before the stream so its buffered text reaches the file.
             sw.Close()
             fs.Close()
-            MsgBox(AppConfig.emails.Tables("tMain").Rows.Count & " email" & CountFormatter.GetPlurals(AppConfig.emails.Tables("tMain").Rows.Count) & " found and exported.", MsgBoxStyle.OkOnly, "Export Email Database")
+            MsgBox(AppConfig.emails.Tables("tMain").Rows.Count & " email" & Utilities.GetPlurals(AppConfig.emails.Tables("tMain").Rows.Count) & " found and exported.", MsgBoxStyle.OkOnly, "Export Email Database")
         End If
     End Sub
 

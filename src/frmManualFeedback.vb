@@ -171,7 +171,7 @@ Partial Public Class frmManualFeedback
 				' skips the greying pass and the list refresh.
 				If Temp = 0 Then
 					' Error
-					Snippet = CountFormatter.Parse("<title>", Page)
+					Snippet = Utilities.Parse("<title>", Page)
 					AppResources.ChatLog.Clear()
 					AppResources.ChatLog.Write("<b>" & Snippet & "</b>", 3, -1)
 					AppResources.Popup.Show("<b>" & Snippet & "</b>", 1, 6000)
@@ -183,7 +183,7 @@ Partial Public Class frmManualFeedback
 					' Without the end-of-results marker there is no limit for the row scan, so
 					' the search stops here too.
 					If PrevTemp = 0 Then
-						Snippet = CountFormatter.Parse("<title>", Page)
+						Snippet = Utilities.Parse("<title>", Page)
 						AppResources.ChatLog.Clear()
 						AppResources.ChatLog.Write("<b>" & Snippet & "</b>", 3, -1)
 						AppResources.Popup.Show("<b>" & Snippet & "</b>", 1, 6000)
@@ -539,7 +539,7 @@ Partial Public Class frmManualFeedback
 					ID = LstAuctions.Items(i).SubItems(2).Text
 					strFile = LstAuctions.Items(i).SubItems(5).Text
 
-					strResponse = ItemNameParser.Extract(Username)
+					strResponse = EmailAddressParser.Extract(Username)
 
 					' An empty result skips the row, so nothing is logged, greyed or recorded.
 					If strResponse <> String.Empty Then
@@ -694,7 +694,7 @@ Partial Public Class frmManualFeedback
 
 		For i = 0 To LstAuctions.Items.Count - 1
 			If LstAuctions.Items(i).Checked = True Then
-				Address = ItemNameParser.Extract(LstAuctions.Items(i).SubItems(3).Text)
+				Address = EmailAddressParser.Extract(LstAuctions.Items(i).SubItems(3).Text)
 
 				If Address <> String.Empty Then
 					If Recipients = String.Empty Then
@@ -711,7 +711,7 @@ Partial Public Class frmManualFeedback
 		' One link opens for all recipients together, and nothing opens when no checked row
 		' gives an address.
 		If Recipients <> String.Empty Then
-			CountFormatter.OpenUrl(ResourceLoader.ResolveString(1243299420) & Recipients)
+			Utilities.OpenUrl(ResourceLoader.ResolveString(1243299420) & Recipients)
 		End If
 
 		Cursor = Cursors.Arrow
@@ -763,7 +763,7 @@ Partial Public Class frmManualFeedback
 				Username = LstAuctions.Items(i).SubItems(1).Text
 				' One page opens per checked row, with a one-second pause between them.
 				' DoEvents lets the form repaint during the pauses.
-				CountFormatter.OpenUrl("http://feedback.ebay.com/ws/eBayISAPI.dll?ViewItem&Item=" & CountFormatter.GetScore() & "&Requested=" & Username)
+				Utilities.OpenUrl("http://feedback.ebay.com/ws/eBayISAPI.dll?ViewItem&Item=" & Utilities.GetScore() & "&Requested=" & Username)
 				Application.DoEvents()
 				Thread.Sleep(1000)
 			End If

@@ -54,7 +54,7 @@ Public Class MailTests
     End Sub
 
     Private Sub UseServer(ByVal fullName As String, ByVal password As String, Optional ByVal port As Integer = 0)
-        AppConfig.cms.Tables("tblSmtpServer").Rows.Add(fullName, "shop@example.com", password, "127.0.0.1",
+        AppConfig.SmtpServer.Tables("tblSmtpServer").Rows.Add(fullName, "shop@example.com", password, "127.0.0.1",
                                                        If(port = 0, DirectCast(mServer.LocalEndpoint, IPEndPoint).Port, port), False)
     End Sub
 
@@ -93,7 +93,7 @@ Public Class MailTests
         UseServer("Shop Owner", String.Empty, closedPort)
         Assert.NotEqual(String.Empty, MailSender.SendMail("amy@example.com", "Your order", "<p>Shipped</p>"))
 
-        AppConfig.cms.Tables("tblSmtpServer").Rows.Clear()
+        AppConfig.SmtpServer.Tables("tblSmtpServer").Rows.Clear()
         UseServer("Shop Owner", "secret")
         Assert.NotEqual(String.Empty, MailSender.SendMail("amy@example.com", "Your order", "<p>Shipped</p>"))
         Assert.Empty(mMessages)

@@ -1,6 +1,6 @@
 Imports System.Text.RegularExpressions
 
-Module ItemNameParser
+Module EmailAddressParser
     ''' <summary>
     ''' The e-mail address that the text holds, or String.Empty when it holds none.
     ''' </summary>

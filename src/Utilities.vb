@@ -1,4 +1,4 @@
-Module CountFormatter
+Module Utilities
     ''' <summary>
     ''' The plural ending for a count: "s" unless the count is 1.
     ''' </summary>
