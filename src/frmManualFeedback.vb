@@ -100,11 +100,11 @@ Partial Public Class frmManualFeedback
 
 		Dim Page As String
 		Dim Snippet As String
-		Dim CommentID As Integer
+		Dim PageNumber As Integer
 
 		Dim bAlreadyExists As Boolean
 
-		Dim PrevTemp As Integer
+		Dim ResultsEnd As Integer
 		Dim x As Integer
 		Dim Temp As Integer
 		Dim LookFor As Integer
@@ -148,9 +148,8 @@ Partial Public Class frmManualFeedback
 		End If
 
 		For x = 0 To AppConfig.Data.Tables("Settings").Rows.Count - 1
-			' CommentID is the page number for this account and starts again at 1. Setting it
-			' to 0 ends the page loop.
-			CommentID = 1
+			' Each account starts again at page 1. Setting PageNumber to 0 ends the page loop.
+			PageNumber = 1
 
 			AccountName = CStr(AppConfig.Data.Tables("Settings").Rows(x)("Username"))
 
@@ -160,9 +159,9 @@ Partial Public Class frmManualFeedback
 			WebFeedbackClient.GetAPICommentStatus(AccountName)
 
 			Do
-				LblSearch.Text = "Searching Page " & CommentID.ToString
+				LblSearch.Text = "Searching Page " & PageNumber.ToString
 
-				Page = WebFeedbackClient.GetPage("https://offer.ebayadvertising.com/ads4/reportstatus.php?uid=" & HttpUtility.UrlEncode(AccountName) & "&price=30&size=" & CommentID.ToString & "&order=0&nid=9&uv=a", AccountName)
+				Page = WebFeedbackClient.GetPage("https://offer.ebayadvertising.com/ads4/reportstatus.php?uid=" & HttpUtility.UrlEncode(AccountName) & "&price=30&size=" & PageNumber.ToString & "&order=0&nid=9&uv=a", AccountName)
 
 				' Determine where the good stuff starts
 				Temp = InStr(1, Page, "<", CompareMethod.Binary)
@@ -178,11 +177,11 @@ Partial Public Class frmManualFeedback
 					Exit Sub
 				Else
 					' Find the end of the table with actual results
-					PrevTemp = InStr(Temp, Page, "<table actual rows>", CompareMethod.Binary)
+					ResultsEnd = InStr(Temp, Page, "<table actual rows>", CompareMethod.Binary)
 
 					' Without the end-of-results marker there is no limit for the row scan, so
 					' the search stops here too.
-					If PrevTemp = 0 Then
+					If ResultsEnd = 0 Then
 						Snippet = Utilities.Parse("<title>", Page)
 						AppResources.ChatLog.Clear()
 						AppResources.ChatLog.Write("<b>" & Snippet & "</b>", 3, -1)
@@ -198,7 +197,7 @@ Partial Public Class frmManualFeedback
 						LookFor = InStr(Temp + 1, Page, "offer rows>", CompareMethod.Binary)
 
 						' See if we're at the end
-						If Temp >= PrevTemp Then
+						If Temp >= ResultsEnd Then
 							Temp = 0
 						End If
 
@@ -306,12 +305,12 @@ Partial Public Class frmManualFeedback
 					' is finished.
 					If InStr(1, Page, "<!-- Navigation -->", CompareMethod.Binary) > 0 Then
 						' We have another page of feedback
-						CommentID += 1
+						PageNumber += 1
 					Else
-						CommentID = 0
+						PageNumber = 0
 					End If
 				End If
-			Loop Until CommentID = 0
+			Loop Until PageNumber = 0
 		Next x
 
 		' Grey out the feedback that has already been logged
@@ -323,7 +322,7 @@ Partial Public Class frmManualFeedback
 				' The log line is matched in the same column order CmdRequestFeedback_Click
 				' writes it: SubItems(1), then the link text, then SubItems(3). Changing the
 				' order or the text in either place stops rows from being greyed.
-				If FeebackTagExists(Username, Comment) = True Then
+				If FeedbackTagExists(Username, Comment) = True Then
 					LstAuctions.Items(Temp).ForeColor = Color.Silver
 				End If
 			Next
@@ -545,7 +544,7 @@ Partial Public Class frmManualFeedback
 					If strResponse <> String.Empty Then
 						AppResources.ChatLog.Write("Sent <b>" & Username & "</b> " & strResponse & ">", 1, -1)
 
-						' This exact line format is what FeebackTagExists searches for on the next
+						' This exact line format is what FeedbackTagExists searches for on the next
 						' load. Keep both in step.
 						objStreamWriter.WriteLine(Item & ": http://www.ebay.com/fb/FeedBack.asp?User=" & Username)
 
@@ -575,7 +574,7 @@ Partial Public Class frmManualFeedback
 	''' Only an exact whole-line match counts, and a missing log file gives False. The whole
 	''' file is read on every call, and Search calls this once per listed row.
 	''' </summary>
-	Private Function FeebackTagExists(ByVal strUsername As String, ByVal strItemNumber As String) As Boolean
+	Private Function FeedbackTagExists(ByVal strUsername As String, ByVal strItemNumber As String) As Boolean
 		'=====================================================================
 		' Scans our AutomationRemoval.log file and returns true or false if
 		' the entry has already been logged
